@@ -98,7 +98,7 @@ Public Class ComTcpPort
         If IsOpen() Then Exit Sub
         IsComport = False
         IpHostname = IP
-        IpPort = IPPort
+        Me.IpPort = IPPort
     End Sub
     ''' <summary>
     ''' TcpClient.Connected reflects the last socket operation, not a live check.

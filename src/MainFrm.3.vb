@@ -130,7 +130,7 @@ Partial Public Class MainFrm
         PrüfeWieEigentümer()
     End Sub
 
-    Private Sub MessorteBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MessorteBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MessorteBindingSource.CurrentItemChanged
         PrüfeWieEigentümer()  'Kann nur hier greifen, sonst Zugriffsfehler auf grafische Oberfläche
 
         UpdateInfofelder()

@@ -179,7 +179,7 @@ Partial Public Class MainFrm
             If SetupThePrinting(Me.MessorteDataGridView) Then PrintDocument2.Print()
         End If
 
-        If MainTabControl.SelectedTab.Name = "MesungenTabPage" Then
+        If MainTabControl.SelectedTab.Name = "MessungenTabPage" Then
             If SetupThePrinting(Me.MessungenDataGridView) Then PrintDocument2.Print()
         End If
 

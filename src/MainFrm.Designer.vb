@@ -902,7 +902,6 @@ Partial Class MainFrm
         Me.KundenTabPage.Controls.Add(Me.BtnAddCustomer)
         Me.KundenTabPage.Controls.Add(Me.KundenTabControl)
         Me.KundenTabPage.Controls.Add(Me.KundenBindingNavigator)
-        Me.KundenTabPage.ImageKey = My.Resources.Resources.Value00
         Me.KundenTabPage.Name = "KundenTabPage"
         Me.ToolTip.SetToolTip(Me.KundenTabPage, My.Resources.Resources.Value00)
         Me.KundenTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -959,7 +958,6 @@ Partial Class MainFrm
         Me.KundenEinzelnTabPage.Controls.Add(Me.StrasseTextBox)
         Me.KundenEinzelnTabPage.Controls.Add(NameLabel)
         Me.KundenEinzelnTabPage.Controls.Add(Me.NameTextBox)
-        Me.KundenEinzelnTabPage.ImageKey = My.Resources.Resources.Value00
         Me.KundenEinzelnTabPage.Name = "KundenEinzelnTabPage"
         Me.ToolTip.SetToolTip(Me.KundenEinzelnTabPage, My.Resources.Resources.Value00)
         Me.KundenEinzelnTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1066,7 +1064,6 @@ Partial Class MainFrm
         '
         resources.ApplyResources(Me.KundengesamtTabPage, "KundengesamtTabPage")
         Me.KundengesamtTabPage.Controls.Add(Me.KundenDataGridView)
-        Me.KundengesamtTabPage.ImageKey = My.Resources.Resources.Value00
         Me.KundengesamtTabPage.Name = "KundengesamtTabPage"
         Me.ToolTip.SetToolTip(Me.KundengesamtTabPage, My.Resources.Resources.Value00)
         Me.KundengesamtTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1309,7 +1306,6 @@ Partial Class MainFrm
         Me.MessorteTabPage.Controls.Add(Me.MessorteBindingNavigator)
         Me.MessorteTabPage.Controls.Add(Me.MessorteInfoLabel)
         Me.MessorteTabPage.Controls.Add(Me.MessorteTabControl)
-        Me.MessorteTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteTabPage.Name = "MessorteTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteTabPage, My.Resources.Resources.Value00)
         Me.MessorteTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1436,7 +1432,6 @@ Partial Class MainFrm
         '
         resources.ApplyResources(Me.MessorteEinzelnTabPage, "MessorteEinzelnTabPage")
         Me.MessorteEinzelnTabPage.Controls.Add(Me.MessorteEinzelnTabControl)
-        Me.MessorteEinzelnTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteEinzelnTabPage.Name = "MessorteEinzelnTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteEinzelnTabPage, My.Resources.Resources.Value00)
         Me.MessorteEinzelnTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1478,7 +1473,6 @@ Partial Class MainFrm
         Me.MessorteEigentümerTabPage.Controls.Add(Me.MessortnameTextBox)
         Me.MessorteEigentümerTabPage.Controls.Add(AnlagennummerLabel)
         Me.MessorteEigentümerTabPage.Controls.Add(Me.AnlagennummerTextBox)
-        Me.MessorteEigentümerTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteEigentümerTabPage.Name = "MessorteEigentümerTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteEigentümerTabPage, My.Resources.Resources.Value00)
         Me.MessorteEigentümerTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1582,7 +1576,6 @@ Partial Class MainFrm
         Me.MessorteKesselTabPage.Controls.Add(Me.Kessel_TypTextBox)
         Me.MessorteKesselTabPage.Controls.Add(Kessel_HerstellerLabel)
         Me.MessorteKesselTabPage.Controls.Add(Me.Kessel_HerstellerTextBox)
-        Me.MessorteKesselTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteKesselTabPage.Name = "MessorteKesselTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteKesselTabPage, My.Resources.Resources.Value00)
         Me.MessorteKesselTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1641,7 +1634,6 @@ Partial Class MainFrm
         Me.MessorteBrennerTabPage.Controls.Add(Me.Brenner_TypTextBox)
         Me.MessorteBrennerTabPage.Controls.Add(Brenner_HerstellerLabel)
         Me.MessorteBrennerTabPage.Controls.Add(Me.Brenner_HerstellerTextBox)
-        Me.MessorteBrennerTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteBrennerTabPage.Name = "MessorteBrennerTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteBrennerTabPage, My.Resources.Resources.Value00)
         Me.MessorteBrennerTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1702,7 +1694,6 @@ Partial Class MainFrm
         '
         resources.ApplyResources(Me.MessorteGesamtTabPage, "MessorteGesamtTabPage")
         Me.MessorteGesamtTabPage.Controls.Add(Me.MessorteDataGridView)
-        Me.MessorteGesamtTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteGesamtTabPage.Name = "MessorteGesamtTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteGesamtTabPage, My.Resources.Resources.Value00)
         Me.MessorteGesamtTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1753,7 +1744,6 @@ Partial Class MainFrm
         Me.MessungenTabPage.Controls.Add(Me.NeueMessungButton)
         Me.MessungenTabPage.Controls.Add(Me.MessungenBindingNavigator)
         Me.MessungenTabPage.Controls.Add(Me.MessungenTabControl)
-        Me.MessungenTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessungenTabPage.Name = "MessungenTabPage"
         Me.ToolTip.SetToolTip(Me.MessungenTabPage, My.Resources.Resources.Value00)
         Me.MessungenTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1878,7 +1868,6 @@ Partial Class MainFrm
         '
         resources.ApplyResources(Me.MessungenGesamtTabPage, "MessungenGesamtTabPage")
         Me.MessungenGesamtTabPage.Controls.Add(Me.MessungenDataGridView)
-        Me.MessungenGesamtTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessungenGesamtTabPage.Name = "MessungenGesamtTabPage"
         Me.ToolTip.SetToolTip(Me.MessungenGesamtTabPage, My.Resources.Resources.Value00)
         Me.MessungenGesamtTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -1971,7 +1960,6 @@ Partial Class MainFrm
         Me.MessdatenTabpage.Controls.Add(Me.ButtonWordExport)
         Me.MessdatenTabpage.Controls.Add(Me.MessdatenTabControl)
         Me.MessdatenTabpage.Controls.Add(Me.MessdatenInfoLabel)
-        Me.MessdatenTabpage.ImageKey = My.Resources.Resources.Value00
         Me.MessdatenTabpage.Name = "MessdatenTabpage"
         Me.ToolTip.SetToolTip(Me.MessdatenTabpage, My.Resources.Resources.Value00)
         Me.MessdatenTabpage.ToolTipText = My.Resources.Resources.Value00
@@ -2038,7 +2026,6 @@ Partial Class MainFrm
         '
         resources.ApplyResources(Me.MessdatenNumerischTabPage, "MessdatenNumerischTabPage")
         Me.MessdatenNumerischTabPage.Controls.Add(Me.MessdatenDataGridView)
-        Me.MessdatenNumerischTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessdatenNumerischTabPage.Name = "MessdatenNumerischTabPage"
         Me.ToolTip.SetToolTip(Me.MessdatenNumerischTabPage, My.Resources.Resources.Value00)
         Me.MessdatenNumerischTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -2398,7 +2385,6 @@ Partial Class MainFrm
         resources.ApplyResources(Me.MessdatenGrafischTabPage, "MessdatenGrafischTabPage")
         Me.MessdatenGrafischTabPage.Controls.Add(Me.chk3DView)
         Me.MessdatenGrafischTabPage.Controls.Add(Me.MeasurementsChart)
-        Me.MessdatenGrafischTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessdatenGrafischTabPage.Name = "MessdatenGrafischTabPage"
         Me.ToolTip.SetToolTip(Me.MessdatenGrafischTabPage, My.Resources.Resources.Value00)
         Me.MessdatenGrafischTabPage.ToolTipText = My.Resources.Resources.Value00
@@ -2455,7 +2441,6 @@ Partial Class MainFrm
         Me.OnlineTabpage.Controls.Add(Me.lblSetup)
         Me.OnlineTabpage.Controls.Add(Me.OnlineDataGrid)
         Me.OnlineTabpage.Controls.Add(Me.OnlineChart)
-        Me.OnlineTabpage.ImageKey = My.Resources.Resources.Value00
         Me.OnlineTabpage.Name = "OnlineTabpage"
         Me.ToolTip.SetToolTip(Me.OnlineTabpage, My.Resources.Resources.Value00)
         Me.OnlineTabpage.ToolTipText = My.Resources.Resources.Value00
@@ -2655,7 +2640,6 @@ Partial Class MainFrm
         resources.ApplyResources(Me.BigdisplayTabpage, "BigdisplayTabpage")
         Me.BigdisplayTabpage.Controls.Add(Me.chkDisplayMenu)
         Me.BigdisplayTabpage.Controls.Add(Me.OnlinePanel)
-        Me.BigdisplayTabpage.ImageKey = My.Resources.Resources.Value00
         Me.BigdisplayTabpage.Name = "BigdisplayTabpage"
         Me.ToolTip.SetToolTip(Me.BigdisplayTabpage, My.Resources.Resources.Value00)
         Me.BigdisplayTabpage.ToolTipText = My.Resources.Resources.Value00
@@ -2699,7 +2683,6 @@ Partial Class MainFrm
         Me.MessorteInstallationTabPage.Controls.Add(Me.WerksnummerTextBox)
         Me.MessorteInstallationTabPage.Controls.Add(ZählernummerLabel)
         Me.MessorteInstallationTabPage.Controls.Add(Me.ZählernummerTextBox)
-        Me.MessorteInstallationTabPage.ImageKey = My.Resources.Resources.Value00
         Me.MessorteInstallationTabPage.Name = "MessorteInstallationTabPage"
         Me.ToolTip.SetToolTip(Me.MessorteInstallationTabPage, My.Resources.Resources.Value00)
         Me.MessorteInstallationTabPage.ToolTipText = My.Resources.Resources.Value00
