@@ -79,7 +79,8 @@ Public Class ComTcpPort
     Public Property ReadTimeout As Integer
         Set(ByVal value As Integer)
             ComPort.ReadTimeout = value
-            TcpPort.ReceiveTimeout = value
+            ' After a TCP session the closed TcpClient throws on any setting, so it is set on TCP only.
+            If Not IsComport Then TcpPort.ReceiveTimeout = value
             If Not Stream Is Nothing Then Stream.ReadTimeout = value
         End Set
         Get

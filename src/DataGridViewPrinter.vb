@@ -33,11 +33,19 @@ Public Class DataGridViewPrinter
     ''' Draws the next page. Without a title text the document's name stands as the title.
     ''' </summary>
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
+        ' Mono's printer graphics places text in points but lines in the page unit (1/100 inch),
+        ' so the text would miss its cells: work in points scaled to 1/100 inch, where both agree
+        ' (Mono ignores PageScale; the transform is set, not added, as the graphics serves each page).
+        ' Mono's Font.GetHeight(g) leaves out that scale, so heights are taken at 100 dpi.
+        g.PageUnit = GraphicsUnit.Point
+        g.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         Dim Page As PageSettings = ThePrintDocument.DefaultPageSettings
         Dim Left As Single = Page.Margins.Left
         Dim Top As Single = Page.Margins.Top
-        Dim Bottom As Single = Page.Bounds.Height - Page.Margins.Bottom
-        Dim PageWidth As Single = Page.Bounds.Width - Page.Margins.Left - Page.Margins.Right
+        ' The page's size comes from its paper: Mono's PageSettings.Bounds is the area inside the margins.
+        Dim Paper As Size = If(Page.Landscape, New Size(Page.PaperSize.Height, Page.PaperSize.Width), New Size(Page.PaperSize.Width, Page.PaperSize.Height))
+        Dim Bottom As Single = Paper.Height - Page.Margins.Bottom
+        Dim PageWidth As Single = Paper.Width - Page.Margins.Left - Page.Margins.Right
 
         Dim Columns As New List(Of DataGridViewColumn)
         Dim TableWidth As Single = 0
@@ -50,7 +58,9 @@ Public Class DataGridViewPrinter
         If IsCenterOnPage AndAlso TableWidth < PageWidth Then Left += (PageWidth - TableWidth) / 2
 
         Dim Font As Font = TheDataGridView.Font
-        Dim RowHeight As Single = Font.GetHeight(g) + 6
+        Dim RowHeight As Single = Font.GetHeight(100) + 6
+        ' One line a cell, cut with "..." as on the screen, so a long text doesn't run into the next row.
+        Dim CellFormat As New StringFormat(StringFormatFlags.NoWrap) With {.Trimming = StringTrimming.EllipsisCharacter}
         Dim Y As Single = Top
         PageNumber += 1
 
@@ -60,7 +70,7 @@ Public Class DataGridViewPrinter
             Using TitleBrush As New SolidBrush(TheTitleColor)
                 g.DrawString(Title, TheTitleFont, TitleBrush, Left, Y)
             End Using
-            Y += TheTitleFont.GetHeight(g) + 10
+            Y += TheTitleFont.GetHeight(100) + 10
         End If
 
         Dim X As Single = Left
@@ -68,7 +78,7 @@ Public Class DataGridViewPrinter
             Dim Cell As New RectangleF(X, Y, Column.Width, RowHeight)
             g.FillRectangle(Brushes.LightGray, Cell)
             g.DrawRectangle(Pens.Black, X, Y, Column.Width, RowHeight)
-            g.DrawString(Column.HeaderText, Font, Brushes.Black, Cell)
+            g.DrawString(Column.HeaderText, Font, Brushes.Black, Cell, CellFormat)
             X += Column.Width
         Next
         Y += RowHeight
@@ -81,7 +91,7 @@ Public Class DataGridViewPrinter
             For Each Column As DataGridViewColumn In Columns
                 Dim Cell As New RectangleF(X, Y, Column.Width, RowHeight)
                 g.DrawRectangle(Pens.Black, X, Y, Column.Width, RowHeight)
-                g.DrawString(TheDataGridView.Rows(CurrentRow).Cells(Column.Index).FormattedValue.ToString(), Font, Brushes.Black, Cell)
+                g.DrawString(TheDataGridView.Rows(CurrentRow).Cells(Column.Index).FormattedValue.ToString(), Font, Brushes.Black, Cell, CellFormat)
                 X += Column.Width
             Next
             Y += RowHeight

@@ -432,14 +432,15 @@ Public Class EinstellungenDBFrm
 
         Try
             sw = New System.IO.StreamReader(ImportFile, System.Text.Encoding.Default)
-            ' DataGridView will not remove its uncommitted new row, so the last grid row is
-            ' deselected first. This relies on the grid showing that row. Only rows present in the
-            ' grid are removed.
+            ' DataGridView will not remove its uncommitted new row, so that last grid row is
+            ' deselected first where the grid shows one (these grids don't). Only rows present in
+            ' the grid are removed.
             If ImportMode = ImportModus.OVERWRITE Then
                 DG.SelectAll()
-                DG.Rows(DG.Rows.Count - 1).Selected = False
-                For Each d As DataGridViewRow In DG.SelectedRows
-                    DG.Rows.Remove(d)
+                If DG.AllowUserToAddRows Then DG.Rows(DG.Rows.Count - 1).Selected = False
+                ' Mono's grid takes a removed row off its display only, not out of its list.
+                For Each d As Object In DG.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.DataBoundItem).ToList()
+                    DBS.Remove(d)
                 Next
             End If
             ' An empty file makes ReadLine return Nothing, so Split throws and the Catch returns

@@ -87,7 +87,9 @@ Public Class InfoFrm
         nBl = My.Computer.FileSystem.GetDriveInfo(System.IO.Path.GetPathRoot(My.Settings.BackupPath)).AvailableFreeSpace \ (CLng(1024) * 1024 * 1024)
         sValue = nBl.ToString
         ListBox1.Items.Add("Freier Speicher auf Sicherungs-Laufwerk : " & Chr(9) & sValue & " GB")
-        nBl = My.Computer.FileSystem.GetDriveInfo("C:\").AvailableFreeSpace \ (CLng(1024) * 1024 * 1024)
+        ' The system drive is the root of the common data folder ("C:\" on Windows, "/" under Mono,
+        ' which has no drive letters).
+        nBl = My.Computer.FileSystem.GetDriveInfo(System.IO.Path.GetPathRoot(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData))).AvailableFreeSpace \ (CLng(1024) * 1024 * 1024)
         sValue = nBl.ToString
         ListBox1.Items.Add("Freier Speicher auf System-Laufwerk : " & Chr(9) & sValue & " GB")
         sValue = System.Runtime.InteropServices.RuntimeEnvironment.GetSystemVersion
@@ -179,8 +181,13 @@ Public Class InfoFrm
         If sBody.Length > 0 Then
             AddMailParam(sAllParam, "body=" & sBody.Replace(vbLf, "%0d").Replace(vbCr, "%0a"))
         End If
-        ' Opens the mailto URI in the default mail program.
-        Process.Start("mailto: " & sRecipient & sAllParam)
+        ' Opens the mailto URI in the default mail program. Mono can't start a link itself
+        ' (Win32Exception), so there it is handed to the desktop's opener.
+        Try
+            Process.Start("mailto: " & sRecipient & sAllParam)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", """mailto: " & sRecipient & sAllParam & """")
+        End Try
     End Sub
 
     Private Sub EMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EMailButton.Click

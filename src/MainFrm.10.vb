@@ -75,9 +75,8 @@ Partial Public Class MainFrm
         Dim Messungsindex As Integer = MessungenDataGridView.SelectedRows.Count - 1
         For Each item As DataGridViewRow In MessungenDataGridView.SelectedRows
             ' Moving the parent binding source to the row's index makes MessdatenBindingSource
-            ' list that measurement's data. The cast throws if its DataSource is not a
-            ' BindingSource.
-            CType(MessdatenBindingSource.DataSource, BindingSource).Position = item.Index
+            ' list that measurement's data.
+            MessungenBindingSource.Position = item.Index
             If item.Cells(4).Value <> My.Resources.ContinousMeasurement Then    'testen ob es eine Punktmessung ist
                 ' Only the first data row of the measurement is exported, because Exit For leaves
                 ' after one pass.
@@ -248,8 +247,8 @@ Partial Public Class MainFrm
         Bild.Size = MeasurementsChart.Size
         MeasurementsChart.DrawToBitmap(memoryImage, Bild)
         ' Both diagram methods write the same file in the startup folder, so each export
-        ' overwrites the previous image.
-        memoryImage.Save(System.Windows.Forms.Application.StartupPath + "\Diagramm.Bmp")
+        ' overwrites the previous image. Path.Combine, because libgdiplus (Mono) takes a backslash as part of the name.
+        memoryImage.Save(IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "Diagramm.Bmp"))
     End Sub
     Private Sub GetOnlineDiagramm()  'Nur Export
         Dim memoryImage As Drawing.Bitmap
@@ -257,7 +256,7 @@ Partial Public Class MainFrm
         memoryImage = New Drawing.Bitmap(OnlineChart.Width, OnlineChart.Height)
         Bild.Size = OnlineChart.Size
         OnlineChart.DrawToBitmap(memoryImage, Bild)
-        memoryImage.Save(System.Windows.Forms.Application.StartupPath + "\Diagramm.Bmp")
+        memoryImage.Save(IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "Diagramm.Bmp"))
     End Sub
     Public Function GetFormular_Report1() As String
         ' A culture tag containing "de" selects German, then one containing "fr" selects French;

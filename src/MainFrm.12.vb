@@ -103,7 +103,11 @@ Partial Public Class MainFrm
         ' InitializeComponent load their texts in the new language.
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(lang)
 
-        ' Writes the current data to file before the rebuild.
+        ' Writes the current data to file before the rebuild, rows still being added included.
+        KundenBindingSource.EndEdit()
+        MessorteBindingSource.EndEdit()
+        MessungenBindingSource.EndEdit()
+        MessdatenBindingSource.EndEdit()
         SaveDatabase()
 
         My.Settings.MainTabControlIndex = MainTabControl.SelectedIndex
@@ -122,6 +126,10 @@ Partial Public Class MainFrm
         ' Removing and re-creating all controls discards every current selection and binding
         ' position, which is why the data, tab indices, grid settings and positions are all stored
         ' first.
+        ' Disposed rather than left to Mono's finalizer, whose ToolStripTextBox cleanup ends the program.
+        For Each c As Control In Me.Controls.Cast(Of Control)().ToList()
+            c.Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
 

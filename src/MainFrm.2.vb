@@ -13,6 +13,21 @@ Partial Public Class MainFrm
         chkNetworkConnection.Visible = True
         txtIpAddress.Visible = True
 
+        ' Mono's Binding doesn't turn the Boolean column into a CheckState by itself.
+        AddHandler WieeigentümerCheckBox.DataBindings("CheckState").Format, Sub(s, ev) ev.Value = If(TypeOf ev.Value Is Boolean, If(ev.Value, CheckState.Checked, CheckState.Unchecked), CheckState.Indeterminate)
+        AddHandler WieeigentümerCheckBox.DataBindings("CheckState").Parse, Sub(s, ev) ev.Value = (ev.Value = CheckState.Checked)
+        ' Mono's BindingSource can't keep the designer's master/detail chain (BindingSourceChain.vb).
+        MoveToAddedRows(KundenBindingSource)
+        FollowParent(MessdatenBindingSource, MessungenBindingSource, DAS5DatabaseDataSet.Relations("Messungen_Messdaten"))
+        FollowParent(MessungenBindingSource, MessorteBindingSource, DAS5DatabaseDataSet.Relations("Messorte_Messungen"))
+        FollowParent(MessorteBindingSource, KundenBindingSource, DAS5DatabaseDataSet.Relations("Kunden_Messorte"))
+        PullOnChange(Me)
+        ' Mono's DataGridView maps its columns to a re-pointed list only once it has a window: the grids
+        ' on tab pages not shown yet get theirs now (the card import and the CSV export read their cells).
+        For Each grid As DataGridView In {MessorteDataGridView, MessungenDataGridView, MessdatenDataGridView}
+            Dim window As IntPtr = grid.Handle
+        Next
+        ' The chain above is laid while the tables are empty: the grids' handlers read cells of rows they can't map yet.
         LoadDatabase("")
 
         ' Empty collections replace missing ones, so these three settings are never Nothing after
@@ -38,6 +53,8 @@ Partial Public Class MainFrm
             autoKundennummerList.Add(row("Kundennummer").ToString())
         Next
         KundenSucheToolStripTextBox.AutoCompleteCustomSource = autoKundennummerList
+        ' Mono lays a ToolStripTextBox out as wide as its text, so the empty search box would not show.
+        KundenSucheToolStripTextBox.TextBox.MinimumSize = New Size(150, 0)
 
 
         MainTabControl.SelectedIndex = My.Settings.MainTabControlIndex

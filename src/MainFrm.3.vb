@@ -369,6 +369,8 @@ Partial Public Class MainFrm
         'Sofortsuche
         Dim searchtext As String
         searchtext = KundenSucheToolStripTextBox.Text
+        ' Leaving the box empties it; the customer found stays current.
+        If searchtext = "" Then Exit Sub
 
         Try
             ' This is an exact match on Kundennummer only. Enter runs the full-text search

@@ -431,7 +431,7 @@ Partial Public Class MainFrm
         If Protocol.ConnectToJ2KNOnTcp(Hostname, Port) Then
             btnVerbinden.Text = My.Resources.Disconnect
             Me.EnableTCPIPSettings(False)
-            Me.ToolStripStatusLabel1.Text = My.Resources.ConnectedOn
+            Me.ToolStripStatusLabel1.Text = My.Resources.ConnectedOn & Hostname
             Me.lblSetup.Text = My.Resources.SerialNumberString & Protocol.Serialnumber
 
             Me.IsOpen = True

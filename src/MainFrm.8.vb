@@ -98,9 +98,8 @@ Partial Public Class MainFrm
         For Each item As DataGridViewRow In MessungenDataGridView.SelectedRows
             ' This moves the outer binding source to the selected grid row so that
             ' MessdatenBindingSource, which draws from it, follows that row. Count and the loop
-            ' below depend on this position. CType throws if the DataSource is not a
-            ' BindingSource.
-            CType(MessdatenBindingSource.DataSource, BindingSource).Position = item.Index
+            ' below depend on this position.
+            MessungenBindingSource.Position = item.Index
 
             ' The first selected series starts at row SelectedRows.Count - 1, and each further
             ' series starts one row lower, so the last series processed starts at row 0.

@@ -26,6 +26,17 @@ Namespace My
 #End If
 #End Region
 
+        ' Mono's settings provider writes a setting that still holds its default as an empty value,
+        ' so after the first save e.g. MessgeraetBaudRate read back "" (the serial connect converts
+        ' it to Integer). Assigning the default value once makes it written.
+        Protected Overrides Sub OnSettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs)
+            For Each value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Dim current As Object = value.PropertyValue
+                If value.UsingDefaultValue Then value.PropertyValue = current
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
 

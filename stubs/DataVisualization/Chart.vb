@@ -342,6 +342,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 doc.DocumentName = chart.Name
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        ' Mono's printer graphics places text in points but lines in 1/100 inch: work in
+                        ' points scaled to 1/100 inch, where both agree (Mono ignores PageScale).
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
                         Dim m = e.MarginBounds
                         Dim f = Math.Min(m.Width / Math.Max(1, chart.Width), m.Height / Math.Max(1, chart.Height))
                         PrintPaint(e.Graphics, New Rectangle(m.Left, m.Top, CInt(chart.Width * f), CInt(chart.Height * f)))

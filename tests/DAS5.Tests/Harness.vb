@@ -36,7 +36,11 @@ Public Module Harness
         Dim frm As DAS5.MainFrm = DAS5.My.MyProject.Forms.MainFrm
         WithAnswers(Sub()
                         frm.BeendenToolStripMenuItem.PerformClick()
-                        Pump(2)
+                        Dim until As Date = Date.Now.AddSeconds(30)
+                        While Not frm.IsDisposed AndAlso Date.Now < until
+                            Pump(0.2)
+                        End While
+                        Pump(0.5)
                     End Sub)
         DAS5.My.MyProject.Forms.MainFrm = Nothing
     End Sub
@@ -88,6 +92,28 @@ Public Module Harness
     Public Function Answer(result As DialogResult) As Func(Of Form, Boolean)
         Return Function(f As Form)
                    f.DialogResult = result
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>
+    ''' An answer that takes the window and then runs steps on it, such as clicking its buttons; the
+    ''' windows that the steps open go to the next answers. The steps must close the window.
+    ''' </summary>
+    Public Function Drive(Of T As Form)(steps As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   f.BeginInvoke(Sub() steps(CType(f, T)))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>An answer to a file dialog: the user chose path and pressed Open or Save.</summary>
+    Public Function AnswerFile(path As String) As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
                    Return True
                End Function
     End Function
