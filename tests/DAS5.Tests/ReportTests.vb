@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>The report exports, the Word export and the stored-data chart, each from its button.</summary>
 <Collection("Program")>
@@ -47,18 +46,6 @@ Public Class ReportTests
                End Function
     End Function
 
-    ''' <summary>Mono's file dialogs are forms: types the name into the file name box and presses Save/Open.</summary>
-    Private Shared Function ChooseFile(fileName As String) As Func(Of Form, Boolean)
-        Return Function(f As Form)
-                   Dim dlg = TryCast(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f), FileDialog)
-                   If dlg Is Nothing Then Return False
-                   Dim part = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
-                   CType(part("fileNameComboBox"), ComboBox).Text = fileName
-                   CType(part("openSaveButton"), Button).PerformClick()
-                   Return True
-               End Function
-    End Function
-
     Private Shared Function NewFile(name As String) As String
         Dim file As String = Path.Combine(OutFolder, name)
         IO.File.Delete(file)
@@ -80,7 +67,7 @@ Public Class ReportTests
         frm.MessdatenDataGridView.Rows(2).Selected = True
         Dim file As String = NewFile("daten.xls")
 
-        WithAnswers(Sub() frm.ButtonPdfExportPunkt.PerformClick(), Remark("Filter neu"), ChooseFile(file))
+        WithAnswers(Sub() frm.ButtonPdfExportPunkt.PerformClick(), Remark("Filter neu"), AnswerFile(file))
         CloseMainWindow()
 
         Dim report As String = IO.File.ReadAllText(file)
@@ -100,7 +87,7 @@ Public Class ReportTests
         frm.MessungenDataGridView.Rows(1).Selected = True
         Dim file As String = NewFile("messungen.pdf")
 
-        WithAnswers(Sub() frm.ButtonPdfExportPunktMessungen.PerformClick(), Remark("Abgasweg frei"), ChooseFile(file))
+        WithAnswers(Sub() frm.ButtonPdfExportPunktMessungen.PerformClick(), Remark("Abgasweg frei"), AnswerFile(file))
         CloseMainWindow()
 
         Dim report As String = IO.File.ReadAllText(file)
@@ -120,7 +107,7 @@ Public Class ReportTests
         IO.File.Delete(ChartImage)
         Dim file As String = NewFile("grafik.pdf")
 
-        WithAnswers(Sub() frm.ButtonPdfExport.PerformClick(), Remark("Verlauf"), ChooseFile(file))
+        WithAnswers(Sub() frm.ButtonPdfExport.PerformClick(), Remark("Verlauf"), AnswerFile(file))
         CloseMainWindow()
 
         Assert.Contains("txtBemerkungen = Verlauf", IO.File.ReadAllText(file))
@@ -170,8 +157,8 @@ Public Class ReportTests
         Dim shown As New StringWriter(), console As TextWriter = System.Console.Out
         System.Console.SetOut(shown)
         Try
-            WithAnswers(Sub() frm.ButtonWordExport.PerformClick(), ChooseFile(withMark))
-            WithAnswers(Sub() frm.ButtonWordExport.PerformClick(), ChooseFile(without))
+            WithAnswers(Sub() frm.ButtonWordExport.PerformClick(), AnswerFile(withMark))
+            WithAnswers(Sub() frm.ButtonWordExport.PerformClick(), AnswerFile(without))
         Finally
             System.Console.SetOut(console)
         End Try
