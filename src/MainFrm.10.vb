@@ -170,11 +170,14 @@ Partial Public Class MainFrm
         ' The title uses the current culture's short date pattern and long time pattern.
         Parameter(28) = New ReportParameter("txtReportTitle", String.Concat({My.Resources.PointmeasurementFrom, Date.Now.ToString("d"), My.Resources.At, Dnow.ToString("T"), My.Resources.oClock}))
 
-        ' Ratio that rescales a measured concentration using the O2 value in row 2 and the value
-        ' in row 10. With row 10 = 3 and row 2 = 9 it is (21 - 3) / (21 - 9) = 1.5. If row 2 holds
-        ' 21 the divisor is zero, and Double division then gives Infinity or NaN instead of
-        ' throwing.
-        Dim Faktor As Double = (21 - CDbl(OnlineDataGrid.Rows(10).Cells(1).Value.ToString)) / (21 - CDbl(OnlineDataGrid.Rows(2).Cells(1).Value.ToString))        'Faktor für Mg/m3
+        ' Grid rows follow the shown codes that ReadData_DoWork polls: 0 O2, 1 CO, 3 NO, 5 NO2, 8 SO2,
+        ' 10 H2, 11 H2 converted, 12 S6, 13 S6 converted, 14 CxHy, 17 pressure, 18 CO2, 19 lambda,
+        ' 20 losses, 21 efficiency, 22 dew point, 23 draught, 24 flow.
+        ' Ratio that rescales a measured concentration from the O2 in row 0 to the device's reference
+        ' O2 (NOXReferenz, in tenths). With reference 3 and O2 9 it is (21 - 3) / (21 - 9) = 1.5. If
+        ' row 0 holds 21 the divisor is zero, and Double division then gives Infinity or NaN instead
+        ' of throwing.
+        Dim Faktor As Double = (21 - NOXReferenz / 10) / (21 - CDbl(OnlineDataGrid.Rows(0).Cells(1).Value.ToString))        'Faktor für Mg/m3
         Dim EinheitText1 As String
 
         Dim CO_Wert0 As Double = 0      'Mg/m3 Werte
@@ -186,58 +189,59 @@ Partial Public Class MainFrm
         Dim S6_Wert0 As Double = 0
 
         ' From here until On Error GoTo 0, a failing line is skipped and execution goes on, so a
-        ' cell that does not convert leaves its value at 0. Any error after On Error GoTo 0
+        ' cell that does not convert leaves its value at 0, and a mg value whose ppm cell does not
+        ' convert keeps its placeholder. Any error after On Error GoTo 0
         ' propagates out of the method.
         On Error Resume Next
-        CO_Wert0 = CDbl(OnlineDataGrid.Rows(4).Cells(1).Value)      'Mg/m3 Werte Einlesen
-        NO_Wert0 = CDbl(OnlineDataGrid.Rows(5).Cells(1).Value)
-        NO2_Wert0 = CDbl(OnlineDataGrid.Rows(6).Cells(1).Value)
-        SO2_Wert0 = CDbl(OnlineDataGrid.Rows(7).Cells(1).Value)
-        CxHy_Wert0 = CDbl(OnlineDataGrid.Rows(8).Cells(1).Value)
-        H2_Wert0 = CDbl(OnlineDataGrid.Rows(19).Cells(1).Value)
-        S6_Wert0 = CDbl(OnlineDataGrid.Rows(20).Cells(1).Value)
+        CO_Wert0 = CDbl(OnlineDataGrid.Rows(1).Cells(1).Value)      'Mg/m3 Werte Einlesen
+        NO_Wert0 = CDbl(OnlineDataGrid.Rows(3).Cells(1).Value)
+        NO2_Wert0 = CDbl(OnlineDataGrid.Rows(5).Cells(1).Value)
+        SO2_Wert0 = CDbl(OnlineDataGrid.Rows(8).Cells(1).Value)
+        CxHy_Wert0 = CDbl(OnlineDataGrid.Rows(14).Cells(1).Value)
+        H2_Wert0 = CDbl(OnlineDataGrid.Rows(11).Cells(1).Value)
+        S6_Wert0 = CDbl(OnlineDataGrid.Rows(13).Cells(1).Value)
 
         'ppm Werte Einstellen 
         'Hauptmessdaten 
         EinheitText1 = My.Resources.MgM3
         Parameter(56) = New ReportParameter("BerechneteEinheit", EinheitText1)
-        ' These are placeholders for the mg values; the calculated values below replace all five.
+        ' These are placeholders for the mg values; the calculated values below replace them.
         Parameter(44) = New ReportParameter("txtValueCOmg", My.Resources.EmptyValue)
         Parameter(45) = New ReportParameter("txtValueNOmg", My.Resources.EmptyValue)
         Parameter(46) = New ReportParameter("txtValueNO2mg", My.Resources.EmptyValue)
         Parameter(47) = New ReportParameter("txtValueSO2mg", My.Resources.EmptyValue)
         Parameter(48) = New ReportParameter("txtValueCxHymg", My.Resources.EmptyValue)
+        Parameter(32) = New ReportParameter("txtValueO2Proz", OnlineDataGrid.Rows(0).Cells(1).Value.ToString & "%")           'Messdaten Einfüllen
+        Parameter(33) = New ReportParameter("txtValueCO2Proz", OnlineDataGrid.Rows(18).Cells(1).Value.ToString & "%")
+        Parameter(34) = New ReportParameter("txtValueLambda", OnlineDataGrid.Rows(19).Cells(1).Value.ToString)
+        Parameter(35) = New ReportParameter("txtValueVerluste", OnlineDataGrid.Rows(20).Cells(1).Value.ToString & "%")
+        Parameter(36) = New ReportParameter("txtValueETA", OnlineDataGrid.Rows(21).Cells(1).Value.ToString & "%")
+
+        Parameter(37) = New ReportParameter("txtValueCOppm", OnlineDataGrid.Rows(1).Cells(1).Value.ToString & My.Resources.Ppm)       'Ppm Messdaten
+        Parameter(38) = New ReportParameter("txtValueNOppm", OnlineDataGrid.Rows(3).Cells(1).Value.ToString & My.Resources.Ppm)
+        Parameter(39) = New ReportParameter("txtValueNO2ppm", OnlineDataGrid.Rows(5).Cells(1).Value.ToString & My.Resources.Ppm)
+        Parameter(40) = New ReportParameter("txtValueSO2ppm", OnlineDataGrid.Rows(8).Cells(1).Value.ToString & My.Resources.Ppm)
+        Parameter(41) = New ReportParameter("txtValueCxHyppm", OnlineDataGrid.Rows(14).Cells(1).Value.ToString & My.Resources.Ppm)
+        Parameter(42) = New ReportParameter("txtValueH2ppm", OnlineDataGrid.Rows(10).Cells(1).Value.ToString & My.Resources.Ppm)      'H2 Ppm
+        Parameter(43) = New ReportParameter("txtValueS6ppm", OnlineDataGrid.Rows(12).Cells(1).Value.ToString & My.Resources.Ppm)      'S6 Ppm
+
+
+        Parameter(44) = New ReportParameter("txtValueCOmg", (System.Convert.ToDouble(OnlineDataGrid.Rows(1).Cells(1).Value.ToString) * 1.25 * Faktor).ToString + EinheitText1)
+        Parameter(45) = New ReportParameter("txtValueNOmg", (System.Convert.ToDouble(OnlineDataGrid.Rows(3).Cells(1).Value.ToString) * 1.34 * Faktor).ToString + EinheitText1)
+        Parameter(46) = New ReportParameter("txtValueNO2mg", (System.Convert.ToDouble(OnlineDataGrid.Rows(5).Cells(1).Value.ToString) * 2.05 * Faktor).ToString + EinheitText1)
+        Parameter(47) = New ReportParameter("txtValueSO2mg", (System.Convert.ToDouble(OnlineDataGrid.Rows(8).Cells(1).Value.ToString) * 2.86 * Faktor).ToString + EinheitText1)
+        Parameter(48) = New ReportParameter("txtValueCxHymg", (System.Convert.ToDouble(OnlineDataGrid.Rows(14).Cells(1).Value.ToString) * 1.96 * Faktor).ToString + EinheitText1)
         On Error GoTo 0
-        Parameter(32) = New ReportParameter("txtValueO2Proz", OnlineDataGrid.Rows(2).Cells(1).Value.ToString & "%")           'Messdaten Einfüllen
-        Parameter(33) = New ReportParameter("txtValueCO2Proz", OnlineDataGrid.Rows(14).Cells(1).Value.ToString & "%")
-        Parameter(34) = New ReportParameter("txtValueLambda", OnlineDataGrid.Rows(12).Cells(1).Value.ToString)
-        Parameter(35) = New ReportParameter("txtValueVerluste", OnlineDataGrid.Rows(13).Cells(1).Value.ToString & "%")
-        Parameter(36) = New ReportParameter("txtValueETA", OnlineDataGrid.Rows(14).Cells(1).Value.ToString & "%")
 
-        Parameter(37) = New ReportParameter("txtValueCOppm", OnlineDataGrid.Rows(4).Cells(1).Value.ToString & My.Resources.Ppm)       'Ppm Messdaten
-        Parameter(38) = New ReportParameter("txtValueNOppm", OnlineDataGrid.Rows(5).Cells(1).Value.ToString & My.Resources.Ppm)
-        Parameter(39) = New ReportParameter("txtValueNO2ppm", OnlineDataGrid.Rows(6).Cells(1).Value.ToString & My.Resources.Ppm)
-        Parameter(40) = New ReportParameter("txtValueSO2ppm", OnlineDataGrid.Rows(7).Cells(1).Value.ToString & My.Resources.Ppm)
-        Parameter(41) = New ReportParameter("txtValueCxHyppm", OnlineDataGrid.Rows(8).Cells(1).Value.ToString & My.Resources.Ppm)
-        Parameter(42) = New ReportParameter("txtValueH2ppm", OnlineDataGrid.Rows(18).Cells(1).Value.ToString & My.Resources.Ppm)      'H2 Ppm
-        Parameter(43) = New ReportParameter("txtValueS6ppm", OnlineDataGrid.Rows(22).Cells(1).Value.ToString & My.Resources.Ppm)      'S6 Ppm
+        ' The H2 and S6 mg values come straight from the device's converted rows, without a factor
+        ' or O2 rescaling.
+        Parameter(49) = New ReportParameter("txtValueH2mg", OnlineDataGrid.Rows(11).Cells(1).Value.ToString & EinheitText1)      'H2 mg
+        Parameter(50) = New ReportParameter("txtValueS6mg", OnlineDataGrid.Rows(13).Cells(1).Value.ToString & EinheitText1)      'S6 mg
 
-
-        Parameter(44) = New ReportParameter("txtValueCOmg", (System.Convert.ToDouble(OnlineDataGrid.Rows(4).Cells(1).Value.ToString) * 1.25 * Faktor).ToString + EinheitText1)
-        Parameter(45) = New ReportParameter("txtValueNOmg", (System.Convert.ToDouble(OnlineDataGrid.Rows(5).Cells(1).Value.ToString) * 1.34 * Faktor).ToString + EinheitText1)
-        Parameter(46) = New ReportParameter("txtValueNO2mg", (System.Convert.ToDouble(OnlineDataGrid.Rows(6).Cells(1).Value.ToString) * 2.05 * Faktor).ToString + EinheitText1)
-        Parameter(47) = New ReportParameter("txtValueSO2mg", (System.Convert.ToDouble(OnlineDataGrid.Rows(7).Cells(1).Value.ToString) * 2.86 * Faktor).ToString + EinheitText1)
-        Parameter(48) = New ReportParameter("txtValueCxHymg", (System.Convert.ToDouble(OnlineDataGrid.Rows(8).Cells(1).Value.ToString) * 1.96 * Faktor).ToString + EinheitText1)
-
-        ' The H2 and S6 mg values come straight from their own grid rows, without a factor or O2
-        ' rescaling.
-        Parameter(49) = New ReportParameter("txtValueH2mg", OnlineDataGrid.Rows(19).Cells(1).Value.ToString & EinheitText1)      'H2 mg
-        Parameter(50) = New ReportParameter("txtValueS6mg", OnlineDataGrid.Rows(20).Cells(1).Value.ToString & EinheitText1)      'S6 mg
-
-        Parameter(51) = New ReportParameter("txtValueBezugO2proz", OnlineDataGrid.Rows(21).Cells(1).Value.ToString & OnlineDataGrid.Rows(21).Cells(2).Value.ToString)
-        Parameter(52) = New ReportParameter("txtValueZug", OnlineDataGrid.Rows(9).Cells(1).Value.ToString & My.Resources.HPa)
-        Parameter(53) = New ReportParameter("txtValueLuftdruck", OnlineDataGrid.Rows(22).Cells(1).Value.ToString & My.Resources.HPa)
-        Parameter(54) = New ReportParameter("txtValueTaupunkt", OnlineDataGrid.Rows(23).Cells(1).Value.ToString & My.Resources.DegreesC)
+        Parameter(51) = New ReportParameter("txtValueBezugO2proz", (NOXReferenz / 10).ToString & "%")
+        Parameter(52) = New ReportParameter("txtValueZug", OnlineDataGrid.Rows(23).Cells(1).Value.ToString & My.Resources.HPa)
+        Parameter(53) = New ReportParameter("txtValueLuftdruck", OnlineDataGrid.Rows(17).Cells(1).Value.ToString & My.Resources.HPa)
+        Parameter(54) = New ReportParameter("txtValueTaupunkt", OnlineDataGrid.Rows(22).Cells(1).Value.ToString & My.Resources.DegreesC)
         Parameter(55) = New ReportParameter("txtValueFlow", OnlineDataGrid.Rows(24).Cells(1).Value.ToString & My.Resources.MS)            'Flow einfüllen
     End Sub 'Einstellungen nicht in Report übernehmen 
     Private Sub GetMeasurementDiagramm() 'Nur Export

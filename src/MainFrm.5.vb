@@ -244,11 +244,13 @@ Partial Public Class MainFrm
     Public Sub BigDisplayMouseMoveHandler(ByVal sender As Label, ByVal e As System.Windows.Forms.MouseEventArgs)
     End Sub
 
+    ' The device's reference O2 in tenths, kept from the last read for the live point report.
+    Dim NOXReferenz As Int16
+
     Private Sub ReadData_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ReadData.DoWork
         'Alle Messwerte lesen und speichern
         Dim Kuerzel As String
         Dim Brennstoff As Int16
-        Dim NOXReferenz As Int16
         ' This runs on the worker thread, so the UI culture is set here for the resource strings
         ' it reads.
         Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(My.Settings.Sprache)

@@ -7,19 +7,19 @@ Imports DAS5.My.Resources
 <Collection("Program")>
 Public Class DeviceTests
 
-    Private Shared Function StartDevice() As Process
+    Friend Shared Function StartDevice() As Process
         Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(ProgramFolder, "J2KDevice.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         p.StandardOutput.ReadLine()     ' "listening on ..."
         Return p
     End Function
 
-    Private Shared Sub StopDevice(p As Process)
+    Friend Shared Sub StopDevice(p As Process)
         If Not p.HasExited Then p.Kill()
         p.WaitForExit()
     End Sub
 
     ''' <summary>Online tab as its user does it: TCP box ticked, IP typed, Verbinden.</summary>
-    Private Shared Sub ConnectOverTcp(frm As DAS5.MainFrm)
+    Friend Shared Sub ConnectOverTcp(frm As DAS5.MainFrm)
         frm.MainTabControl.SelectedTab = frm.OnlineTabpage
         frm.chkNetworkConnection.Checked = True
         frm.txtIpAddress.Text = "127.0.0.1"

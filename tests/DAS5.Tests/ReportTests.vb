@@ -129,6 +129,44 @@ Public Class ReportTests
         Assert.False(IO.File.Exists(ChartImage))
     End Sub
 
+    ''' <summary>
+    ''' Online tab, live updates paused: the point report holds the grid's values and mg/m³ from ppm
+    ''' at the device's reference O2 (3 %); the chart report holds the chart's title and writes the image.
+    ''' </summary>
+    <Fact>
+    Public Sub LiveReportsWriteGridValuesAndChartImage()
+        Dim device As Process = DeviceTests.StartDevice()
+        Dim frm = StartWithData()
+        Try
+            DeviceTests.ConnectOverTcp(frm)
+            frm.btnBreak.PerformClick()
+            Pump(1)
+            Dim value = Function(name As String) CStr(frm.OnlineDataGrid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("ValueName").Value = name).Cells("ValueValue").Value)
+            Dim o2 As String = value(DAS5.My.Resources.Value03), co As String = value(DAS5.My.Resources.Value04)
+            Dim point As String = NewFile("punkt.pdf"), chart As String = NewFile("online.pdf")
+            IO.File.Delete(ChartImage)
+
+            WithAnswers(Sub() frm.ButtonPunktPdfExport.PerformClick(), Remark("live"), AnswerFile(point))
+            WithAnswers(Sub() frm.ButtonOnlinePdfExport.PerformClick(), Remark("Verlauf live"), AnswerFile(chart))
+
+            Dim report As String = IO.File.ReadAllText(point)
+            Assert.Contains("txtKundennummer = K-1001", report)
+            Assert.Contains("txtBemerkungen = live", report)
+            Assert.Contains("txtValueO2Proz = " & o2 & "%", report)
+            Assert.Contains("txtValueCOppm = " & co & DAS5.My.Resources.Ppm, report)
+            Assert.Contains("txtValueCOmg = " & (CDbl(co) * 1.25 * ((21 - 3.0) / (21 - CDbl(o2)))).ToString & DAS5.My.Resources.MgM3, report)
+            Assert.Contains("txtValueBezugO2proz = 3%", report)
+            Assert.Contains("txtValueCxHymg = " & DAS5.My.Resources.EmptyValue, report)
+            report = IO.File.ReadAllText(chart)
+            Assert.Contains("txtBemerkungen = Verlauf live", report)
+            Assert.Contains("txtReportTitle = " & frm.OnlineChart.Titles(0).Text, report)
+            Assert.True(IO.File.Exists(ChartImage))
+        Finally
+            CloseMainWindow()
+            DeviceTests.StopDevice(device)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ChartShowsALineForEachCheckedSeries()
         Dim frm = StartWithData()
