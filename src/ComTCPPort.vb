@@ -195,6 +195,7 @@ Public Class ComTcpPort
                     Buffer = Buffer + Character
                 Else
                     Debug.Print("ReadTo: ReadByte = EndOfStream")
+                    Throw New IO.EndOfStreamException("ReadTo: ReadByte = EndOfStream")
                 End If
             Loop
             Return Buffer

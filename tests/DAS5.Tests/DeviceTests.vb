@@ -93,6 +93,21 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub DeviceThatDropsTheLineEndsTheConnectionWithAMessage()
+        Dim device As Process = StartDevice()
+        Dim frm As DAS5.MainFrm = StartMainWindow()
+        Try
+            ConnectOverTcp(frm)
+            StopDevice(device)
+            Assert.Equal({Resources.Disconnected}, WithAnswers(Sub() Pump(5), Answer(DialogResult.OK)))
+            Assert.Equal(Resources.Disconnected, frm.ToolStripStatusLabel1.Text)
+            Assert.True(frm.btnVerbinden.Enabled)
+        Finally
+            CloseMainWindow()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConnectWhereNoDeviceAnswersEndsNotConnected()
         Dim frm As DAS5.MainFrm = StartMainWindow()
         Try
