@@ -405,6 +405,11 @@ Partial Public Class MainFrm
             Application.DoEvents()
         End While
         ReadData.RunWorkerAsync()
+        ' Its completion shows the disconnect message while the window is still closing: a message
+        ' box shown after the main window has closed keeps the program from ending under Mono.
+        While ReadData.IsBusy
+            Application.DoEvents()
+        End While
         AutomatischeDBSicherung()
 
         ' Pending cell and row edits are committed before SaveDatabase so they are part of the

@@ -19,4 +19,25 @@ Public Class StartTests
         Assert.Equal(0, saved.Kunden.Count)
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a message box shown after the main window has closed keeps the program from
+    ''' ending, and the settings are never saved: the disconnect message must come while it closes.
+    ''' </summary>
+    <Fact>
+    Public Sub CloseShowsTheDisconnectMessageWhileTheWindowIsStillOpen()
+        Dim frm As DAS5.MainFrm = StartMainWindow()
+        Dim windowOpen As New List(Of Boolean)
+        Dim okay As Func(Of Form, Boolean) = Function(f)
+                                                 If f.Text = DAS5.My.Resources.Disconnected Then windowOpen.Add(Not frm.IsDisposed)
+                                                 f.DialogResult = DialogResult.OK
+                                                 Return True
+                                             End Function
+        WithAnswers(Sub()
+                        frm.BeendenToolStripMenuItem.PerformClick()
+                        Pump(2)
+                    End Sub, okay, okay)
+        DAS5.My.MyProject.Forms.MainFrm = Nothing
+        Assert.Equal({True}, windowOpen)
+    End Sub
+
 End Class
