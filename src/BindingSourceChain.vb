@@ -80,6 +80,25 @@ Module BindingSourceChain
         Next
     End Sub
 
+    ''' <summary>
+    ''' Keeps each bound grid to as many rows as its list has: Mono's DataView reports a row added with
+    ''' AddNew a second time when the row is committed, and Mono's grid adds a row for each report. A
+    ''' bound row shows the list's item at its index, so the row too many is the grid's last; removing it
+    ''' takes it off the grid only.
+    ''' </summary>
+    Public Sub KeepGridRowsToList(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            Dim grid As DataGridView = TryCast(c, DataGridView)
+            Dim source As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
+            If source IsNot Nothing Then
+                AddHandler source.ListChanged, Sub(sender, e)
+                                                   If e.ListChangedType = ListChangedType.ItemAdded AndAlso grid.Rows.Count > source.Count Then grid.Rows.RemoveAt(grid.Rows.Count - 1)
+                                               End Sub
+            End If
+            KeepGridRowsToList(c)
+        Next
+    End Sub
+
     ''' <summary>The row that AddNew added to source's list, or Nothing for any other change.</summary>
     Private Function AddedRow(ByVal source As BindingSource, ByVal e As ListChangedEventArgs) As DataRowView
         If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= source.Count Then Return Nothing

@@ -27,6 +27,7 @@ Partial Public Class MainFrm
         For Each grid As DataGridView In {MessorteDataGridView, MessungenDataGridView, MessdatenDataGridView}
             Dim window As IntPtr = grid.Handle
         Next
+        KeepGridRowsToList(Me)
         ' The chain above is laid while the tables are empty: the grids' handlers read cells of rows they can't map yet.
         LoadDatabase("")
 

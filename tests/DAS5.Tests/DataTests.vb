@@ -189,10 +189,22 @@ Public Class DataTests
         CloseMainWindow()
     End Sub
 
+    ''' <summary>Each bound grid shows exactly the rows of its list (Mono's grid gained blank rows for rows added with AddNew).</summary>
+    Private Shared Sub AssertNoBlankRows(frm As MainFrm)
+        Dim grids() As DataGridView = {frm.KundenDataGridView, frm.MessorteDataGridView, frm.MessungenDataGridView, frm.MessdatenDataGridView}
+        Assert.Equal(grids.Select(Function(g) CType(g.DataSource, BindingSource).Count), grids.Select(Function(g) g.Rows.Count))
+    End Sub
+
     <Fact>
     Public Sub CardTransferAndPointImportRoundTrip()
         Dim frm As MainFrm = StartMainWindow()
-        AddCustomer(frm, "K1", "K1A", "K1B")
+        AddCustomer(frm, "K1")
+        frm.MainTabControl.SelectedIndex = 1
+        For Each site As String In {"K1A", "K1B"}
+            frm.BtnAddMeasurementplace.PerformClick()
+            frm.AnlagennummerTextBox.Text = site
+        Next
+        frm.MessorteBindingNavigator.MoveFirstItem.PerformClick()
         AddCustomer(frm, "K2", "K2A", "K2B")
         frm.KundenDataGridView.SelectAll()
         App.Settings.CSVIOFolder = Work & Path.DirectorySeparatorChar
@@ -202,7 +214,9 @@ Public Class DataTests
         Dim card As String = Path.Combine(Work, App.Resources.J2KDVTXT)
         Dim slots As List(Of String) = File.ReadAllLines(card, Text.Encoding.Default).ToList()
         Assert.Equal(4, slots.Count)
+        ' Two measurements for a customer that doesn't exist yet.
         slots.Add(slots(0).Replace(",K1A,K1,", ",K3A,K3,"))
+        slots.Add(slots(4))
         For i As Integer = 0 To slots.Count - 1
             Dim fields() As String = slots(i).Split(","c)
             fields(0) = "12.03.2024"
@@ -216,16 +230,18 @@ Public Class DataTests
 
         Dim ds As DAS5DatabaseDataSet = frm.DAS5DatabaseDataSet
         Dim sites = ds.Messdaten.Select(Function(m) m.MessungenRow.MessorteRow.KundenRow.Kundennummer & "/" & m.MessungenRow.MessorteRow.Anlagennummer)
-        Assert.Equal({"K1/K1A", "K1/K1B", "K2/K2A", "K2/K2B", "K3/K3A"}, sites.ToArray())
-        Assert.Equal({0.5F, 1.5F, 2.5F, 3.5F, 4.5F}, ds.Messdaten.Select(Function(m) m.O2).ToArray())
+        Assert.Equal({"K1/K1A", "K1/K1B", "K2/K2A", "K2/K2B", "K3/K3A", "K3/K3A"}, sites.ToArray())
+        Assert.Equal({0.5F, 1.5F, 2.5F, 3.5F, 4.5F, 5.5F}, ds.Messdaten.Select(Function(m) m.O2).ToArray())
         Assert.All(ds.Messungen, Sub(m) Assert.Equal("Messung1", m.Bemerkung))
+        AssertNoBlankRows(frm)
         CloseMainWindow()
     End Sub
 
     <Fact>
-    Public Sub ContinuousImportFromTheCardMenuAndCancel()
+    Public Sub ContinuousImportFromTheCardMenuAndCancelThenDeleteTheCustomer()
         Dim frm As MainFrm = StartMainWindow()
         AddCustomer(frm, "L1", "L1A")
+        AddCustomer(frm, "L2", "L2A")
         Dim logger As String = Path.Combine(Work, App.Resources.J2KDL00CSV)
         File.WriteAllLines(logger, File.ReadAllLines(Path.Combine(ProgramFolder, App.Resources.DEMOCSV)).Take(5))
         WithAnswers(Sub() frm.VerlaufsmessungVonKarteEinlesenToolStripMenuItem.PerformClick(), Answer(DialogResult.Cancel))
@@ -236,7 +252,19 @@ Public Class DataTests
         Assert.Equal({App.Resources.ContinousMeasurement, "L1A", "10:00:00", "10:00:20"},
                      {measurement.TypMessung, measurement.MessorteRow.Anlagennummer, measurement.StartMessung.ToString("HH:mm:ss"), measurement.EndeMessung.ToString("HH:mm:ss")})
         Assert.Equal({3.6F, 3.7F, 3.8F}, measurement.GetMessdatenRows().Select(Function(m) m.O2).ToArray())
+        AssertNoBlankRows(frm)
+
+        frm.MainTabControl.SelectedIndex = 0
+        frm.KundenBindingNavigator.MoveLastItem.PerformClick()
+        frm.KundenSucheToolStripTextBox.Text = "L1"
+        WithAnswers(Sub() frm.BtnDelCustomer.PerformClick(), Answer(DialogResult.OK))
+        Dim ds As DAS5DatabaseDataSet = frm.DAS5DatabaseDataSet
+        Assert.Equal({1, 1, 0, 0}, {ds.Kunden.Count, ds.Messorte.Count, ds.Messungen.Count, ds.Messdaten.Count})
+        AssertNoBlankRows(frm)
         CloseMainWindow()
+        Dim saved As New DAS5DatabaseDataSet()
+        saved.ReadXml(DataFile)
+        Assert.Equal({"L2/L2A"}, saved.Messorte.Select(Function(m) m.KundenRow.Kundennummer & "/" & m.Anlagennummer).ToArray())
     End Sub
 
 End Class
