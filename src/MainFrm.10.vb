@@ -327,8 +327,13 @@ Partial Public Class MainFrm
                 If Not (stream Is Nothing) Then
                     stream.Write(bytes, 0, bytes.Length)
                     stream.Close()
-                    ' Opens the saved PDF with the program registered for its extension.
-                    System.Diagnostics.Process.Start(dlg.FileName)
+                    ' Opens the saved PDF with the program registered for its extension; under Mono
+                    ' (Win32Exception) with the desktop's opener.
+                    Try
+                        System.Diagnostics.Process.Start(dlg.FileName)
+                    Catch ex As System.ComponentModel.Win32Exception
+                        Process.Start("xdg-open", """" & dlg.FileName & """")
+                    End Try
                 End If
             Catch
                 MessageBox.Show(My.Resources.FileAlreadyOpen, My.Resources.ErrorString, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -129,8 +129,13 @@ Partial Public Class MainFrm
                     myStream.Write(bytes, 0, bytes.Length)
                     myStream.Close()
 
-                    ' Opens the saved file in the application associated with its extension.
-                    System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                    ' Opens the saved file in the application associated with its extension; under
+                    ' Mono (Win32Exception) with the desktop's opener.
+                    Try
+                        System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                    Catch ex As System.ComponentModel.Win32Exception
+                        Process.Start("xdg-open", """" & saveFileDialog.FileName & """")
+                    End Try
 
 
                 End If
@@ -237,7 +242,11 @@ Partial Public Class MainFrm
                     myStream.Write(bytes, 0, bytes.Length)
                     myStream.Close()
 
-                    System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                    Try
+                        System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                    Catch ex As System.ComponentModel.Win32Exception
+                        Process.Start("xdg-open", """" & saveFileDialog.FileName & """")
+                    End Try
 
                 End If
             Catch ex_ As Exception

@@ -251,8 +251,13 @@ Partial Public Class MainFrm
         ' Disables the menu item only while Process.Start is running.
         HilfeToolStripMenuItem.Enabled = False
         Try
-            ' If the language-specific help file cannot be opened, the English PDF is tried.
-            Diagnostics.Process.Start(Application.StartupPath & "\" & My.Resources.HELPPDF)
+            ' If the language-specific help file cannot be opened, the English PDF is tried. Mono
+            ' can't start a document itself (Win32Exception), so there it is handed to the desktop's opener.
+            Try
+                Diagnostics.Process.Start(Application.StartupPath & "\" & My.Resources.HELPPDF)
+            Catch ex As System.ComponentModel.Win32Exception
+                Process.Start("xdg-open", """" & IO.Path.GetFullPath(Application.StartupPath & "\" & My.Resources.HELPPDF) & """")
+            End Try
         Catch ex As Exception
             Diagnostics.Process.Start(Application.StartupPath & "\pelnetix-DAS5-e.pdf")
         End Try

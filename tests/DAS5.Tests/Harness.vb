@@ -88,6 +88,27 @@ Public Module Harness
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Puts a stand-in for the desktop's opener (xdg-open) first on PATH that writes the path it is
+    ''' handed to a log, and returns a function that waits for that log's lines.
+    ''' </summary>
+    Public Function LogDesktopOpener() As Func(Of String())
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "das5-opener")
+        Dim log As String = Path.Combine(folder, "opened.log")
+        Directory.CreateDirectory(folder)
+        File.Delete(log)
+        File.WriteAllText(Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & log & "'" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(folder, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return Function()
+                   Dim until As Date = Date.Now.AddSeconds(5)
+                   While Not File.Exists(log) AndAlso Date.Now < until
+                       Pump(0.1)
+                   End While
+                   Return If(File.Exists(log), File.ReadAllLines(log), {})
+               End Function
+    End Function
+
     ''' <summary>An answer that closes the window with the given result (a message box's button).</summary>
     Public Function Answer(result As DialogResult) As Func(Of Form, Boolean)
         Return Function(f As Form)

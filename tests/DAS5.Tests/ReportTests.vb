@@ -66,9 +66,13 @@ Public Class ReportTests
         frm.MessdatenDataGridView.Rows(1).Selected = True
         frm.MessdatenDataGridView.Rows(2).Selected = True
         Dim file As String = NewFile("daten.xls")
+        Dim opened = LogDesktopOpener()
 
-        WithAnswers(Sub() frm.ButtonPdfExportPunkt.PerformClick(), Remark("Filter neu"), AnswerFile(file))
+        Dim seen = WithAnswers(Sub() frm.ButtonPdfExportPunkt.PerformClick(), Remark("Filter neu"), AnswerFile(file))
+        Assert.Equal({file}, opened())
         CloseMainWindow()
+
+        Assert.DoesNotContain(DAS5.My.Resources.ErrorString, seen)
 
         Dim report As String = IO.File.ReadAllText(file)
         Assert.Contains("Format: Excel", report)
@@ -86,9 +90,13 @@ Public Class ReportTests
         frm.MessungenDataGridView.Rows(0).Selected = True
         frm.MessungenDataGridView.Rows(1).Selected = True
         Dim file As String = NewFile("messungen.pdf")
+        Dim opened = LogDesktopOpener()
 
-        WithAnswers(Sub() frm.ButtonPdfExportPunktMessungen.PerformClick(), Remark("Abgasweg frei"), AnswerFile(file))
+        Dim seen = WithAnswers(Sub() frm.ButtonPdfExportPunktMessungen.PerformClick(), Remark("Abgasweg frei"), AnswerFile(file))
+        Assert.Equal({file}, opened())
         CloseMainWindow()
+
+        Assert.DoesNotContain(DAS5.My.Resources.ErrorString, seen)
 
         Dim report As String = IO.File.ReadAllText(file)
         Assert.Contains("txtKundennummer = K-1001", report)
@@ -106,9 +114,13 @@ Public Class ReportTests
         frm.MessdatenTabControl.SelectedIndex = 1
         IO.File.Delete(ChartImage)
         Dim file As String = NewFile("grafik.pdf")
+        Dim opened = LogDesktopOpener()
 
-        WithAnswers(Sub() frm.ButtonPdfExport.PerformClick(), Remark("Verlauf"), AnswerFile(file))
+        Dim seen = WithAnswers(Sub() frm.ButtonPdfExport.PerformClick(), Remark("Verlauf"), AnswerFile(file))
+        Assert.Equal({file}, opened())
         CloseMainWindow()
+
+        Assert.DoesNotContain(DAS5.My.Resources.ErrorString, seen)
 
         Assert.Contains("txtBemerkungen = Verlauf", IO.File.ReadAllText(file))
         Assert.True(IO.File.Exists(ChartImage))

@@ -40,4 +40,14 @@ Public Class StartTests
         Assert.Equal({True}, windowOpen)
     End Sub
 
+    <Fact>
+    Public Sub HelpHandsTheShippedHelpFileToTheDesktopOpener()
+        Dim opened = LogDesktopOpener()
+        Dim frm As DAS5.MainFrm = StartMainWindow()
+        frm.HilfeToolStripMenuItem.PerformClick()
+        Assert.Equal({Path.Combine(ProgramFolder, DAS5.My.Resources.HELPPDF)}, opened())
+        Assert.True(File.Exists(opened()(0)))
+        CloseMainWindow()
+    End Sub
+
 End Class
