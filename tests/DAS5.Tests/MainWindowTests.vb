@@ -50,6 +50,8 @@ Public Class MainWindowTests
 
         Assert.NotSame(oldSites, frm.MessorteBindingSource)
         Assert.Equal("M-1", frm.AnlagennummerTextBox.Text)
+        Assert.Equal({"File", "Settings", "Customers", "Do you really want to delete the selected rows?"},
+                     {frm.DateiToolStripMenuItem.Text, frm.EinstellungenToolStripMenuItem.Text, frm.KundenTabPage.Text.Trim(), DAS5.My.Resources.DeleteMarkedRows})
         AddCustomer(frm, "K-2", "Schmidt", "Ringweg 12")
         Assert.Empty(Sites(frm))
         AddSite(frm, "K-2", "S-1")
@@ -59,7 +61,8 @@ Public Class MainWindowTests
         GC.Collect()
         GC.WaitForPendingFinalizers()
 
-        DAS5.My.Settings.Sprache = "de-DE"
+        WithAnswers(Sub() frm.DeutschToolStripMenuItem.PerformClick(), Answer(DialogResult.Yes))
+        Assert.Equal({"Datei", "Kunden"}, {frm.DateiToolStripMenuItem.Text, frm.KundenTabPage.Text.Trim()})
         CloseMainWindow()
     End Sub
 
