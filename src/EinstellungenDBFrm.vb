@@ -436,6 +436,9 @@ Public Class EinstellungenDBFrm
             ' deselected first where the grid shows one (these grids don't). Only rows present in
             ' the grid are removed.
             If ImportMode = ImportModus.OVERWRITE Then
+                ' A row left pending by AddNew ("Neuer Kunde") goes with the others; Mono's list
+                ' would drop it with the first row removed and then fail to find it.
+                DBS.CancelEdit()
                 DG.SelectAll()
                 If DG.AllowUserToAddRows Then DG.Rows(DG.Rows.Count - 1).Selected = False
                 ' Mono's grid takes a removed row off its display only, not out of its list.

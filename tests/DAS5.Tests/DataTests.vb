@@ -1,4 +1,4 @@
-Imports DAS5
+﻿Imports DAS5
 Imports App = DAS5.My
 
 ''' <summary>
@@ -165,7 +165,6 @@ Public Class DataTests
         AddCustomer(frm, "C2")
         Dim file As Func(Of Integer, String) = Function(i) Path.Combine(Work, "k" & i & ".csv")
         Dim customers As Func(Of String) = Function() String.Join(" ", frm.DAS5DatabaseDataSet.Kunden.Select(Function(k) k.Kundennummer & "/" & k.Name))
-        Dim afterImports As New List(Of String)
         InDialog(Of EinstellungenDBFrm)(frm.DatenbankToolStripMenuItem,
             Sub(d)
                 d.DatabaseTabControl.SelectedTab = d.ImportExportTabPage
@@ -175,6 +174,20 @@ Public Class DataTests
                     d.ExportSeparatorComboBox.SelectedIndex = i
                     WithAnswers(Sub() d.ExportCSVButton.PerformClick(), AnswerFile(file(i)), Answer(DialogResult.OK))
                 Next
+            End Sub)
+        Assert.Equal({",", ";", "|", vbTab}, Enumerable.Range(0, 4).Select(Function(i) IO.File.ReadAllLines(file(i))(1).Substring(2, 1)).ToArray())
+        CloseMainWindow()
+
+        ' The customers come from the data file, and one more is typed after Neuer Kunde and left pending.
+        frm = StartMainWindow()
+        frm.BtnAddCustomer.PerformClick()
+        frm.KundennummerTextBox.Text = "C3"
+        frm.KundennummerTextBox.DataBindings(0).WriteValue()
+        Dim afterImports As New List(Of String)
+        InDialog(Of EinstellungenDBFrm)(frm.DatenbankToolStripMenuItem,
+            Sub(d)
+                d.DatabaseTabControl.SelectedTab = d.ImportExportTabPage
+                d.TableComboBox.SelectedItem = "Kunden"
                 d.ExportSeparatorComboBox.SelectedIndex = 1
                 d.ModComboBox.SelectedIndex = 0
                 WithAnswers(Sub() d.ImportCSVButton.PerformClick(), AnswerFile(file(1)), Answer(DialogResult.OK), Answer(DialogResult.OK))
@@ -184,9 +197,12 @@ Public Class DataTests
                 WithAnswers(Sub() d.ImportCSVButton.PerformClick(), AnswerFile(file(3)), Answer(DialogResult.OK))
                 afterImports.Add(customers())
             End Sub)
-        Assert.Equal({",", ";", "|", vbTab}, Enumerable.Range(0, 4).Select(Function(i) IO.File.ReadAllLines(file(i))(1).Substring(2, 1)).ToArray())
         Assert.Equal({"C1/Kunde C1 C2/Kunde C2", "C1/Kunde C1 C2/Kunde C2 C1/Kunde C1 C2/Kunde C2"}, afterImports)
+        AssertNoBlankRows(frm)
         CloseMainWindow()
+        Dim saved As New DAS5DatabaseDataSet()
+        saved.ReadXml(DataFile)
+        Assert.Equal(4, saved.Kunden.Count)
     End Sub
 
     ''' <summary>Each bound grid shows exactly the rows of its list (Mono's grid gained blank rows for rows added with AddNew).</summary>
