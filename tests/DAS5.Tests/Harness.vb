@@ -43,6 +43,10 @@ Public Module Harness
                         Pump(0.5)
                     End Sub)
         DAS5.My.MyProject.Forms.MainFrm = Nothing
+        ' Mono's GDI+ corrupts its heap when the finalizer thread frees fonts while this thread draws
+        ' text; the closed window's fonts are freed here, while nothing draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>Keeps the message loop running for the given seconds (workers report back through it).</summary>
