@@ -25,6 +25,7 @@ Public Module Harness
         Dim frm As DAS5.MainFrm = DAS5.My.MyProject.Forms.MainFrm
         frm.Show()
         Application.DoEvents()
+        FreeFonts()
         Return frm
     End Function
 
@@ -43,8 +44,15 @@ Public Module Harness
                         Pump(0.5)
                     End Sub)
         DAS5.My.MyProject.Forms.MainFrm = Nothing
-        ' Mono's GDI+ corrupts its heap when the finalizer thread frees fonts while this thread draws
-        ' text; the closed window's fonts are freed here, while nothing draws.
+        FreeFonts()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's GDI+ corrupts its heap when the finalizer thread frees fonts while this thread draws text.
+    ''' Mono's menus make a font for each item and drop it; with a large nursery (tests/run) no collection
+    ''' runs meanwhile, and the fonts are freed here, while nothing draws.
+    ''' </summary>
+    Private Sub FreeFonts()
         GC.Collect()
         GC.WaitForPendingFinalizers()
     End Sub
