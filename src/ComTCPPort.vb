@@ -134,6 +134,7 @@ Public Class ComTcpPort
                 Stream.WriteTimeout = 1000
                 Stream.ReadTimeout = 1000
             Else
+                TcpPort.Close()
                 Throw New Exception("Verbindung konnte nicht hergestellt werden zu: " & IpHostname)
             End If
         End If
@@ -221,6 +222,10 @@ Public Class ComTcpPort
             ComPort.DiscardInBuffer()
         Else
             Stream.Flush()
+            Dim Junk(1023) As Byte
+            Do While Stream.DataAvailable
+                Stream.Read(Junk, 0, Junk.Length)
+            Loop
         End If
     End Sub
 End Class
