@@ -113,15 +113,21 @@ Public Class EigeneDatenFrm
         ' ############################################
         ' Neues BIld anzeigen, falls vorhanden
         ' ############################################
-        If MyImage Is Nothing = False Then
-            MyImage.Dispose()
-        End If
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
 
         ' If the path does not exist, the preview stays as it was and the setting is not written.
         If IO.File.Exists(LogoPathTextBox.Text) = True Then
-            MyImage = New Bitmap(LogoPathTextBox.Text)
-            PictureBox1.Image = MyImage
+            Dim NewImage As Bitmap
+            Try
+                NewImage = New Bitmap(LogoPathTextBox.Text)
+            Catch ex As ArgumentException
+                Exit Sub
+            End Try
+            PictureBox1.Image = NewImage
+            If MyImage Is Nothing = False Then
+                MyImage.Dispose()
+            End If
+            MyImage = NewImage
             ' Stores the path as soon as a valid image loads. Closing writes the same value again
             ' from the text box.
             My.Settings.MyLogoPath = LogoPathTextBox.Text
