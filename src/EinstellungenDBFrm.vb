@@ -20,9 +20,10 @@ Public Class EinstellungenDBFrm
     End Sub
 
     ''' <summary>
-    ''' Shared by all maintenance commands. It has no connection string until DBCONNECT runs.
+    ''' Shared by all maintenance commands. It starts with the configured connection string, which
+    ''' DBCONNECT sets again.
     ''' </summary>
-    Dim con As New SqlCeConnection
+    Dim con As New SqlCeConnection(My.Settings.DAS5DatabaseConnectionString)
 
     Private Sub EinstellungenDBFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim I As Integer
@@ -39,12 +40,13 @@ Public Class EinstellungenDBFrm
         If TableComboBox.Items.Count > 0 Then TableComboBox.SelectedIndex = 0
         I = TableComboBox.Items.IndexOf(My.Settings.CSVTablename)
         If I > -1 Then TableComboBox.SelectedIndex = I
-        ' An empty setting selects the first separator. A saved value no longer in the list gives
-        ' -1, which leaves nothing selected.
+        ' An empty setting selects the first separator. A saved value no longer in the list also
+        ' selects the first separator.
         If My.Settings.CSVSeparator = "" Then
             ExportSeparatorComboBox.SelectedIndex = 0
         Else
             ExportSeparatorComboBox.SelectedIndex = ExportSeparatorComboBox.Items.IndexOf(My.Settings.CSVSeparator)
+            If ExportSeparatorComboBox.SelectedIndex = -1 Then ExportSeparatorComboBox.SelectedIndex = 0
         End If
         ' Stored indexes must lie within each item list, since ComboBox throws on larger values.
         SelComboBox.SelectedIndex = My.Settings.CSVSelIndex
@@ -364,7 +366,7 @@ Public Class EinstellungenDBFrm
                     Case ExportModus.TABELLE
                         For Each d As DataGridViewRow In DG.Rows
                             Line = ""
-                            For j = 0 To Titles.Count - 1
+                            For j = 0 To DG.Columns.Count - 1
                                 If DG.Columns(j) IsNot Nothing Then
                                     ' A cell whose Value is Nothing throws here. The Catch then
                                     ' reports it and the function returns False.
@@ -401,7 +403,7 @@ Public Class EinstellungenDBFrm
         Dim Vals() As String
         Dim i As Integer
         Dim Col As DataGridViewColumn
-        Dim sw As System.IO.StreamReader
+        Dim sw As System.IO.StreamReader = Nothing
 
         SepChar = GetCSVSeparator()
 
@@ -453,17 +455,20 @@ Public Class EinstellungenDBFrm
                 Line = sw.ReadLine
                 Vals = Line.Split(SepChar)
                 DBS.AddNew()
-                ' Fields are matched to grid columns by position across all columns, hidden ones
-                ' included, while the export writes visible columns only. A file reads back into
-                ' the same columns only when every column is visible. Extra fields are ignored,
-                ' and missing trailing fields leave the column default.
+                ' Fields are matched by position to the visible grid columns, as the export writes
+                ' visible columns only. Extra fields are ignored, and missing trailing fields
+                ' leave the column default.
+                Dim k As Integer = 0
                 For i = 0 To DG.Columns.Count - 1
                     Col = DG.Columns(i)
-                    If i <= Vals.Count - 1 Then
-                        ' The DataRowView indexer takes a column name, so HeaderText must equal
-                        ' the DataTable column name. A field that cannot be converted to the
-                        ' column type throws. Rows already ended with EndEdit stay in the table.
-                        DBS.Current(Col.HeaderText) = Vals(i)
+                    If Col.Visible Then
+                        If k <= Vals.Count - 1 Then
+                            ' The DataRowView indexer takes a column name, so HeaderText must equal
+                            ' the DataTable column name. A field that cannot be converted to the
+                            ' column type throws. Rows already ended with EndEdit stay in the table.
+                            DBS.Current(Col.HeaderText) = Vals(k)
+                        End If
+                        k += 1
                     End If
                 Next
                 DBS.EndEdit()
@@ -472,6 +477,8 @@ Public Class EinstellungenDBFrm
         Catch ex As Exception
             MsgBox("Error building datatable: " & ex.Message)
             Imp = False
+        Finally
+            If sw IsNot Nothing Then sw.Close()
         End Try
         Return Imp
     End Function
@@ -518,10 +525,11 @@ Public Class EinstellungenDBFrm
 
         SuccessBackup = False
         Try
-            Dim file As System.IO.StreamWriter = System.IO.File.CreateText(sDateiname)
-            file.Write(MainFrm.DAS5DatabaseDataSet.GetXml)
-            file.Flush()
-            file.Close()
+            Using file As System.IO.StreamWriter = System.IO.File.CreateText(sDateiname)
+                file.Write(MainFrm.DAS5DatabaseDataSet.GetXml)
+                file.Flush()
+                file.Close()
+            End Using
             SuccessBackup = True
         Catch ex As Exception
 
@@ -547,14 +555,16 @@ Public Class EinstellungenDBFrm
 
         If DialogResult.OK = RestoreSourceFrm.ShowDialog Then
             Try
-                ' The DataSet is cleared before reading. If ReadXml fails, it stays empty or
-                ' partly loaded.
-                MainFrm.DAS5DatabaseDataSet.Clear()
+                ' The file is read into a copy first. The DataSet is cleared and refilled only
+                ' after ReadXml succeeds.
+                Dim tmp As DataSet = MainFrm.DAS5DatabaseDataSet.Clone()
                 ' DtdProcessing.Prohibit makes a file containing a DTD fail to load. With no
                 ' resolver, no external resources are fetched.
                 Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(RestoreSourceFrm.filename, New System.Xml.XmlReaderSettings With {.DtdProcessing = System.Xml.DtdProcessing.Prohibit, .XmlResolver = Nothing})
-                    MainFrm.DAS5DatabaseDataSet.ReadXml(reader)
+                    tmp.ReadXml(reader)
                 End Using
+                MainFrm.DAS5DatabaseDataSet.Clear()
+                MainFrm.DAS5DatabaseDataSet.Merge(tmp)
                 bSuc = True
             Catch ex As Exception
 

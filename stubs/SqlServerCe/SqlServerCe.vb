@@ -13,6 +13,13 @@ Namespace System.Data.SqlServerCe
         Private _path As String = ""
         Private _inner As SqliteConnection
 
+        Public Sub New()
+        End Sub
+
+        Public Sub New(connectionString As String)
+            Me.ConnectionString = connectionString
+        End Sub
+
         Public Property ConnectionString As String
             Get
                 Return _connectionString

@@ -102,10 +102,14 @@ Public Class DataTests
         File.Copy(database, Path.Combine(Work, "copy.sdf"))
         Try
             Dim frm As MainFrm = StartMainWindow()
+            AddCustomer(frm, "R1")
             Dim log As String = Nothing
             Dim shown As New List(Of Integer)
             InDialog(Of EinstellungenDBFrm)(frm.DatenbankToolStripMenuItem,
                 Sub(d)
+                    ' Reparieren, before any Connect, checks the database file and leaves the data shown as it is.
+                    d.RepairAndCompactButton.PerformClick()
+                    shown.Add(frm.KundenDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) "R1".Equals(r.Cells(0).Value)))
                     d.DatabaseTabControl.SelectedTab = d.SQLTabPage
                     d.DBConnectButton.PerformClick()
                     d.SQLTextBox.Text = "INSERT INTO Kunden (Kundennummer, Name) VALUES ('S1', 'Kunde S1')"
@@ -123,7 +127,7 @@ Public Class DataTests
                     shown.Add(frm.KundenDataGridView.Rows.Count)
                     log = d.MeldungTextBox.Text
                 End Sub)
-            Assert.Equal({1, 0}, shown)
+            Assert.Equal({1, 1, 0}, shown)
             Assert.Contains("CONNECT Open", log)
             Assert.Contains("Rows affected by SQL Command 1", log)
             Assert.Contains("Fehlermeldung: ", log)
