@@ -45,10 +45,13 @@ Public Class KundenZumGerätFrm
         ' With no selected rows, no file is opened or changed and no message is shown.
         If KundenDaten.SelectedRows.Count > 0 Then
             Try
-                ' Opening with append False truncates the file here, before the name is asked for.
-                sw = New System.IO.StreamWriter(sFilename, False, System.Text.Encoding.Default)
-
                 Dim Eingabe As String = InputBox(My.Resources.NameOfMeasurementQuestion, My.Resources.Naming, My.Resources.Measurement)
+                If Eingabe = "" Then
+                    Return
+                End If
+
+                ' Opening with append False truncates the file here, after the name is asked for.
+                sw = New System.IO.StreamWriter(sFilename, False, System.Text.Encoding.Default)
 
                 For CustomerIndex As Integer = KundenDaten.SelectedRows.Count - 1 To 0 Step -1
 
@@ -78,7 +81,7 @@ Public Class KundenZumGerätFrm
                             Kundennummer = Kundennummer.Replace(",", ";")
 
                             ' Input "Messung" with counter 2 gives "Messung 2".
-                            Description = Eingabe + " " + MessungsZähler.ToString()
+                            Description = Messort + " " + MessungsZähler.ToString()
 
                             'output one Messort as CSV
                             'Win 8 ListenName (<16ByteName,)+AnlagenNr+Kundennr+crlf
