@@ -118,7 +118,7 @@ Public Class InfoFrm
         End Try
 
         ListBox2.Items.Add("CONNECT " & Chr(9) & SqlConnection1.State.ToString)
-        ListBox2.Items.Add("Version " & Chr(9) & SqlConnection1.ServerVersion.ToString)
+        ListBox2.Items.Add("Version " & Chr(9) & If(SqlConnection1.State = System.Data.ConnectionState.Open, SqlConnection1.ServerVersion.ToString, String.Empty))
         ListBox2.Items.Add(SetCompactPath("Database name " & Chr(9) & SqlConnection1.Database.ToString, 400, ListBox2.Font, TextFormatFlags.PathEllipsis))
         ListBox2.Items.Add(SetCompactPath("Datasorce " & Chr(9) & SqlConnection1.DataSource.ToString, 400, ListBox2.Font, TextFormatFlags.PathEllipsis))
 
@@ -128,7 +128,7 @@ Public Class InfoFrm
         If GlobalModule.dtLetzteSicherung.ToBinary = 0 Then
             ListBox2.Items.Add("Letzte Sicherung" & Chr(9) & "nicht durchgeführt")
         Else
-            ListBox2.Items.Add("Letzte Sicherung " & Chr(9) & Format(GlobalModule.dtLetzteSicherung, "dd MM yyyy hh : mm"))
+            ListBox2.Items.Add("Letzte Sicherung " & Chr(9) & Format(GlobalModule.dtLetzteSicherung, "dd MM yyyy HH : mm"))
         End If
 
     End Sub
@@ -150,7 +150,7 @@ Public Class InfoFrm
         SaveFileDialog.InitialDirectory = My.Settings.BackupPath
         SaveFileDialog.FileName = "DAS Infomation.txt"
         If SaveFileDialog.ShowDialog() = DialogResult.OK Then
-            Dim outputFile As System.IO.StreamWriter
+            Dim outputFile As System.IO.StreamWriter = Nothing
             Try
                 outputFile = New System.IO.StreamWriter(SaveFileDialog.FileName)
                 For nCount0 As Integer = 0 To ListBox1.Items.Count - 1
@@ -159,7 +159,9 @@ Public Class InfoFrm
                 outputFile.Close()
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+            Finally
+                If outputFile IsNot Nothing Then outputFile.Close()
             End Try
         End If
     End Sub
@@ -179,7 +181,7 @@ Public Class InfoFrm
             AddMailParam(sAllParam, "subject=" & sSubject)
         End If
         If sBody.Length > 0 Then
-            AddMailParam(sAllParam, "body=" & sBody.Replace(vbLf, "%0d").Replace(vbCr, "%0a"))
+            AddMailParam(sAllParam, "body=" & sBody.Replace(vbCr, "%0d").Replace(vbLf, "%0a"))
         End If
         ' Opens the mailto URI in the default mail program. Mono can't start a link itself
         ' (Win32Exception), so there it is handed to the desktop's opener.
@@ -235,7 +237,7 @@ Public Class InfoFrm
     End Sub' PrintDocument1_PrintPage
 
     Private Sub PrnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnButton.Click
-        Dim outputFile As System.IO.StreamWriter
+        Dim outputFile As System.IO.StreamWriter = Nothing
         ' GetTempFileName creates an empty file, and the writer below overwrites it.
         Dim sTempName As String = System.IO.Path.GetTempFileName
         Try
@@ -247,6 +249,10 @@ Public Class InfoFrm
             Next
             outputFile.Close()
         Catch ex As Exception
+            If outputFile IsNot Nothing Then outputFile.Close()
+            System.IO.File.Delete(sTempName)
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         Dim sPath As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
 
@@ -254,13 +260,16 @@ Public Class InfoFrm
         fileToPrint = New System.IO.StreamReader(sTempName)
 
         printFont = New Font("Arial", 10)
-        ' Print the document.
-        PrintDocument1.Print()
-
-        ' Clean up the file stream.
-        fileToPrint.Close()
-        ' Delete the temporary file.
-        System.IO.File.Delete(sTempName)
+        Try
+            ' Print the document.
+            PrintDocument1.Print()
+        Finally
+            ' Clean up the file stream.
+            fileToPrint.Close()
+            printFont.Dispose()
+            ' Delete the temporary file.
+            System.IO.File.Delete(sTempName)
+        End Try
     End Sub
 
 End Class
