@@ -15,10 +15,10 @@ Public Class InputDialog
     End Sub
 
     Private Sub txtInput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInput.KeyPress
-        ' The count is taken before this key is applied, so a newline on line four is accepted and
-        ' every later keystroke is blocked once a fifth line exists.
+        ' The count is taken before this key is applied, so a newline is refused once maxlines
+        ' lines exist; other keys stay allowed so the text can still be edited.
         Dim lineCount As Integer = txtInput.Lines.Count
-        If lineCount > maxlines Then
+        If (e.KeyChar = ControlChars.Cr OrElse e.KeyChar = ControlChars.Lf) AndAlso lineCount >= maxlines Then
             e.Handled = True
         End If
     End Sub
