@@ -2,7 +2,7 @@ Public Class J2KProtocol
     Private Port As New ComTcpPort
     Const STARTCHAR = "$"
     Const ENDCHAR = vbCr
-    Private internSerialnumber As Int16 = 0
+    Private internSerialnumber As Integer = 0
     Private internRFChannel As Byte = 0
     Private internSetup As Byte = 0
     Private internBaudrate As Byte = 0
@@ -150,7 +150,7 @@ Public Class J2KProtocol
         Return retDataStructure
     End Function
 
-    Public ReadOnly Property Serialnumber() As Int16
+    Public ReadOnly Property Serialnumber() As Integer
         Get
             Return internSerialnumber
         End Get
@@ -237,12 +237,14 @@ Public Class J2KProtocol
         Else
             Dum = 0
             ' The sum covers everything except the last two characters, which hold the checksum
-            ' sent by the device.
-            For i As Int16 = 0 To re.Length - 3
-                Dum += Asc((re.Substring(i, 1)).ToCharArray()(0))
+            ' sent by the device. Over TCP the answer still ends with the CR, which is left out.
+            Dim Frame As String = re.TrimEnd(CChar(ENDCHAR))
+            For i As Int16 = 0 To Frame.Length - 3
+                Dum += Asc((Frame.Substring(i, 1)).ToCharArray()(0))
             Next
             Pruef = String.Format("{0:X2}", Dum)
-            If Not (Pruef.Substring(Pruef.Length - 2, 2) = re.Substring(re.Length - 2, 2)) Then
+            If Not (Pruef.Substring(Pruef.Length - 2, 2) = Frame.Substring(Frame.Length - 2, 2)) Then
+                re = ""
             End If
         End If
         'Return answer
@@ -264,9 +266,9 @@ Public Class J2KProtocol
                 Do
                     Dim antw As Integer = Port.BytesToRead
                     Dim b() As Byte = New Byte(antw) {}
-                    Port.Read(b, 0, b.Length)
-                    For Each item In b
-                        table.Add(item)
+                    Dim n As Integer = Port.Read(b, 0, b.Length)
+                    For k As Integer = 0 To n - 1
+                        table.Add(b(k))
                     Next
                 Loop While table.Count < 60
 
@@ -298,9 +300,8 @@ Public Class J2KProtocol
                 ReadError += 1
             End If
         Loop
-        ' Any exception during the call leaves ReadError above 2, so the result is Nothing even if
-        ' a later attempt read a frame.
-        If ReadError > 2 Then
+        ' The result is Nothing unless one of the attempts read a complete frame.
+        If Not IsRead Then
             Return Nothing
         Else
             Return table
@@ -319,7 +320,7 @@ Public Class J2KProtocol
         Else
             ' The data starts after the first five characters of the answer: 4 hex digits for the
             ' serial number, then 2 each for channel, setup and baud.
-            internSerialnumber = Int16.Parse(CInt("&H" & answer.Substring(5, 4)))
+            internSerialnumber = CInt("&H" & answer.Substring(5, 4))
             internRFChannel = Byte.Parse(CInt("&H" & answer.Substring(9, 2)))
             internSetup = Byte.Parse(CInt("&H" & answer.Substring(11, 2)))
             internBaudrate = Byte.Parse(CInt("&H" & answer.Substring(13, 2)))
@@ -503,9 +504,8 @@ Public Class J2KProtocol
             ' Each field is stored at the slot named by its own index, so every index in the
             ' answer must be below 100, or the assignment throws.
             Array.Resize(internalLastReadValues, 100)
-            ' An empty answer (a failed send) gets past this test. No fields are parsed, and the
-            ' previous values are returned with fresh labels.
-            If answer = "False" Then 'Something is wrong (!)
+            ' An empty answer (a failed send) also returns Nothing.
+            If answer = "" Or answer = "False" Then 'Something is wrong (!)
                 Return Nothing
             Else
                 Dim value() As String = answer.Split(CChar(";"))
