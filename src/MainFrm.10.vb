@@ -286,7 +286,7 @@ Partial Public Class MainFrm
         Dim stream As IO.Stream
 
         ' The seconds timer is paused for the whole export and switched back on only at the end of
-        ' this handler.
+        ' this handler, unless the display is paused.
         SekundenTimer.Enabled = False
         PrepareExportOnlineMessung(parameters)
         Dim dlg As New System.Windows.Forms.SaveFileDialog
@@ -341,7 +341,7 @@ Partial Public Class MainFrm
         End If
         bytes = Nothing
 
-        SekundenTimer.Enabled = True
+        SekundenTimer.Enabled = Not IsPause
     End Sub
 
     Public Function GetFormular_Messung() As String

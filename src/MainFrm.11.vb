@@ -28,7 +28,7 @@ Partial Public Class MainFrm
         Dim btn As System.Windows.Forms.Button
         btn = CType(sender, Button)
         ' Live updates stop while the dialog is open and the report renders. They are turned back
-        ' on at the end, also when the dialog is cancelled.
+        ' on at the end unless the display is paused, also when the dialog is cancelled.
         SekundenTimer.Enabled = False
 
         PrepareExportOnlineMessung(Parameters)
@@ -60,7 +60,7 @@ Partial Public Class MainFrm
 
             If (btn.Name = "ButtonPdfExportPunkt") Then
 
-                If saveFileDialog.FileName.IndexOf("." & My.Resources.ExcelExtension) > 0 Then
+                If saveFileDialog.FileName.ToLower.EndsWith("." & My.Resources.ExcelExtension.ToLower) Then
                     'Excel Export
                     dtMessungenExcel = Nothing
                     dtDatenExcel = Nothing
@@ -145,7 +145,7 @@ Partial Public Class MainFrm
             End Try
         End If
         bytes = Nothing
-        SekundenTimer.Enabled = True
+        SekundenTimer.Enabled = Not IsPause
 
     End Sub
 
@@ -194,9 +194,9 @@ Partial Public Class MainFrm
             viewer.LocalReport.EnableExternalImages = True 'Logo
 
 
-            ' Finds the Excel extension text anywhere in the path after the first character.
+            ' Checks whether the file name ends with the Excel extension, ignoring case.
             ' Everything else goes to PDF.
-            If saveFileDialog.FileName.IndexOf(My.Resources.ExcelExtension) > 0 Then
+            If saveFileDialog.FileName.ToLower.EndsWith("." & My.Resources.ExcelExtension.ToLower) Then
                 PrepareExcelTableMessungen(Parameters, dtMessungenExcel, dtDatenExcel, dtMessorteExcel, Parameters(29).Values(0))
                 Array.Resize(Parameters, 1)
                 ' The Excel report takes only the temperature unit. For example, TemperatureUnit
@@ -254,7 +254,7 @@ Partial Public Class MainFrm
             End Try
         End If
         bytes = Nothing
-        SekundenTimer.Enabled = True
+        SekundenTimer.Enabled = Not IsPause
     End Sub
 
     Private Sub MainTabControl_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles MainTabControl.Selecting

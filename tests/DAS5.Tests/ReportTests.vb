@@ -159,7 +159,9 @@ Public Class ReportTests
             IO.File.Delete(ChartImage)
 
             WithAnswers(Sub() frm.ButtonPunktPdfExport.PerformClick(), Remark("live"), AnswerFile(point))
+            Assert.False(frm.SekundenTimer.Enabled)
             WithAnswers(Sub() frm.ButtonOnlinePdfExport.PerformClick(), Remark("Verlauf live"), AnswerFile(chart))
+            Assert.False(frm.SekundenTimer.Enabled)
 
             Dim report As String = IO.File.ReadAllText(point)
             Assert.Contains("txtKundennummer = K-1001", report)
