@@ -350,7 +350,7 @@ Partial Public Class MainFrm
         For Zeile As Integer = 0 To KundenDataGridView.Rows.Count - 1
             For aZelle As Integer = 0 To KundenDataGridView.Rows.Item(Zeile).Cells.Count - 1
                 Zelle = KundenDataGridView.Rows.Item(Zeile).Cells(aZelle)
-                If Zelle.Value IsNot DBNull.Value Or 0 Then
+                If Zelle.Value IsNot Nothing AndAlso Zelle.Value IsNot DBNull.Value Then
                     Text = CStr(Zelle.Value).ToUpper
                     If Text.IndexOf(Ergebniscell) > -1 Then
                         ' The grid row index is used as the binding position, so grid rows must be
@@ -375,7 +375,8 @@ Partial Public Class MainFrm
         Try
             ' This is an exact match on Kundennummer only. Enter runs the full-text search
             ' instead.
-            KundenBindingSource.Position = KundenBindingSource.Find("Kundennummer", searchtext)
+            Dim gefunden As Integer = KundenBindingSource.Find("Kundennummer", searchtext)
+            If gefunden >= 0 Then KundenBindingSource.Position = gefunden
         Catch ex As Exception
 
         End Try
@@ -531,8 +532,7 @@ Partial Public Class MainFrm
     End Function
 
     Private Function GenerateSeries(ByRef aSeries As Windows.Forms.DataVisualization.Charting.Series, ByVal acolor As System.Drawing.Color, ByVal ayAxisType As System.Windows.Forms.DataVisualization.Charting.AxisType, ByVal DataName As String) As Boolean
-        ' On a failed parse or conversion execution continues with the previous d or sngData, so
-        ' that row is still plotted with the last good value. Rows with DBNull are plotted as 0.
+        ' Rows whose date or value cannot be parsed are skipped. Rows with DBNull are plotted as 0.
         On Error Resume Next
 
         Dim row As Integer
@@ -543,8 +543,8 @@ Partial Public Class MainFrm
 
         For row = 0 To MessdatenDataGridView.RowCount - 1
             sDT = CStr(MessdatenDataGridView.Rows(row).Cells("DatumUhrzeitDataGridViewTextboxColumn").Value)
-            ' Passing Nothing as the provider parses with the current culture.
-            d = DateTime.ParseExact(sDT, "dd.MM.yyyy HH:mm:ss", Nothing)
+            ' CStr wrote the date in the current culture, so it is read back in the same culture.
+            If Not DateTime.TryParse(sDT, d) Then Continue For
 
             If Not IsDBNull(MessdatenDataGridView.Rows(row).Cells(DataName).Value) Then
                 sData = CStr(MessdatenDataGridView.Rows(row).Cells(DataName).Value)
@@ -552,7 +552,7 @@ Partial Public Class MainFrm
                 sData = "0"
             End If
 
-            sngData = Convert.ToSingle(sData)
+            If Not Single.TryParse(sData, sngData) Then Continue For
 
             aSeries.Points.AddXY(d, sngData)
         Next

@@ -194,6 +194,8 @@ Public Class ReportTests
         Dim shown = Function() frm.MeasurementsChart.Series.Where(Function(s) s.Enabled).Select(Function(s) s.Name).ToArray()
         Assert.Equal({"O2", "CO"}, shown())
         Assert.Equal({56.0, 64.0, 72.0}, frm.MeasurementsChart.Series("CO").Points.Select(Function(p) p.YValues(0)))
+        ' Each point lies at its row's time, in whatever form the culture writes dates.
+        Assert.Equal({New Date(2024, 3, 5, 12, 0, 0), New Date(2024, 3, 5, 12, 1, 0), New Date(2024, 3, 5, 12, 2, 0)}, frm.MeasurementsChart.Series("CO").Points.Select(Function(p) Date.FromOADate(p.XValue)))
         box("CO").Checked = False
         Assert.Equal({"O2"}, shown())
         CloseMainWindow()
