@@ -48,10 +48,10 @@ Partial Public Class MainFrm
             If MessdatenDataGridView.Columns(i).Visible = True AndAlso MessdatenDataGridView.Columns(i).DataPropertyName <> "Pascal" AndAlso MessdatenDataGridView.Columns(i).DataPropertyName <> "H2" AndAlso MessdatenDataGridView.Columns(i).DataPropertyName.LastIndexOf("Kommentar") < 0 AndAlso MessdatenDataGridView.Columns(i).DataPropertyName.LastIndexOf("ID") < 0 AndAlso MessdatenDataGridView.Columns(i).DataPropertyName.LastIndexOf("Seriennummer") < 0 Then
                 chartSeries(i) = New Series(MessdatenDataGridView.Columns(i).DataPropertyName)
 
-                Dim zuf As New Random(Date.Now.Second)
+                Dim zuf As New Random(Date.Now.Second + i)
 
 
-                GenerateSeries(chartSeries(i), Color.FromArgb(255 / zuf.Next * 255, 255 / zuf.Next * 255, 255 / zuf.Next * 255), DataVisualization.Charting.AxisType.Primary, MessdatenDataGridView.Columns(i).Name)
+                GenerateSeries(chartSeries(i), Color.FromArgb(zuf.Next(256), zuf.Next(256), zuf.Next(256)), DataVisualization.Charting.AxisType.Primary, MessdatenDataGridView.Columns(i).Name)
 
                 MeasurementsChart.Series.Add(chartSeries(i))
                 ' FindMaxByValue fails on a series with no points; the failure is ignored so that
@@ -199,10 +199,11 @@ Partial Public Class MainFrm
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim graphics1 As Graphics = e.Graphics
-        Dim bmp As New Bitmap(Me.MessdatenDataGridView.Width, Me.MessdatenDataGridView.Height)
-        Dim formRect As New Rectangle(50, 50, Me.MessdatenDataGridView.Width, Me.MessdatenDataGridView.Height)
-        Me.MessdatenDataGridView.DrawToBitmap(bmp, formRect)
-        graphics1.DrawImage(bmp, 0, 0)
+        Using bmp As New Bitmap(Me.MessdatenDataGridView.Width, Me.MessdatenDataGridView.Height)
+            Dim formRect As New Rectangle(0, 0, Me.MessdatenDataGridView.Width, Me.MessdatenDataGridView.Height)
+            Me.MessdatenDataGridView.DrawToBitmap(bmp, formRect)
+            graphics1.DrawImage(bmp, 50, 50)
+        End Using
     End Sub
     ''' <summary>
     ''' Returns False when the dialog is cancelled. Otherwise it prepares a DataGridViewPrinter for
@@ -321,15 +322,15 @@ Partial Public Class MainFrm
             MeasurementsChart.Series(name).IsVisibleInLegend = False
             MeasurementsChart.Series(name).Enabled = False
 
-            ' Add below can store the same name more than once, so every copy is removed, not just
-            ' the first.
+            ' Settings saved earlier can hold the same name more than once, so every copy is removed,
+            ' not just the first.
             Do While My.Settings.DiagramCheckSettings.IndexOf(name) >= 0
                 My.Settings.DiagramCheckSettings.Remove(name)
             Loop
         Else
             MeasurementsChart.Series(name).IsVisibleInLegend = True
             MeasurementsChart.Series(name).Enabled = True
-            My.Settings.DiagramCheckSettings.Add(name)
+            If My.Settings.DiagramCheckSettings.IndexOf(name) < 0 Then My.Settings.DiagramCheckSettings.Add(name)
         End If
 
         ' Integer, so the maximum is rounded before the margin is added. A visible maximum of 250
