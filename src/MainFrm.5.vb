@@ -42,8 +42,8 @@ Partial Public Class MainFrm
                         ' same Name would clash in the chart's series collection.
                         Dim Serie As New System.Windows.Forms.DataVisualization.Charting.Series(OnlineDataGrid.Rows(OnlineDataGrid.Rows.Count - 1).Cells("ValueName").Value) 'Neue Serie anlegen mit dem Namen der Messreihe
                         Serie.LegendText = Data(i).Name & " [" & Data(i).Unit & "]"
-                        Dim Rdm As New Random(DateTime.Now.Second)
-                        Call GenerateOnlineSeries(Serie, Color.FromArgb(255 / Rdm.Next * 255, 255 / Rdm.Next * 255, 255 / Rdm.Next * 255), DataVisualization.Charting.AxisType.Primary, OnlineDataGrid.Rows.Count - 1)
+                        Dim Rdm As New Random(Guid.NewGuid().GetHashCode())
+                        Call GenerateOnlineSeries(Serie, Color.FromArgb(Rdm.Next(256), Rdm.Next(256), Rdm.Next(256)), DataVisualization.Charting.AxisType.Primary, OnlineDataGrid.Rows.Count - 1)
 
                         Serie.YValueType = System.Windows.Forms.DataVisualization.Charting.ChartValueType.Double
                         Serie.YValuesPerPoint = 2
@@ -122,7 +122,7 @@ Partial Public Class MainFrm
                                 OnlineChart.ResetAutoValues()
                             End While
                             'und anschließneden Wert nach oben verschieben
-                            For od = 0 To OnlineChart.Series(y).Points.Count - 2
+                            For od = 0 To OnlineChart.Series(y).Points.Count - 1
                                 OnlineChart.Series(y).Points(od).XValue = od
                             Next
                         End If
@@ -168,7 +168,7 @@ Partial Public Class MainFrm
                 If OnlineDataGrid.Rows(8).Cells(1).Value.ToString = "---" Then
                     OnlineDataGrid.Rows(9).Cells(1).Value = "---"
                 End If
-                If OnlineDataGrid.Rows(10).Cells(1).Value.ToString = "---" Then
+                If OnlineDataGrid.RowCount > 11 AndAlso OnlineDataGrid.Rows(10).Cells(1).Value.ToString = "---" Then
                     OnlineDataGrid.Rows(11).Cells(1).Value = "---"
                 End If
             End If
