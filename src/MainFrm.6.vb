@@ -306,6 +306,9 @@ Partial Public Class MainFrm
             PosY = (h / 30)
 
             e.Graphics.DrawString(sA, fontSmall, Brushes.Gray, PosX, PosY)
+            f.Dispose()
+            fname.Dispose()
+            fontSmall.Dispose()
 
         End If
     End Sub
