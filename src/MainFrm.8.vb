@@ -93,16 +93,18 @@ Partial Public Class MainFrm
 
 
         ' From here on, maxRows serves as the target row index, not as a count.
-        maxRows = MessungenDataGridView.SelectedRows.Count
+        maxRows = 1
 
-        For Each item As DataGridViewRow In MessungenDataGridView.SelectedRows
+        ' The series are taken from the end of SelectedRows, so the last one there fills the first
+        ' rows.
+        For Each item As DataGridViewRow In MessungenDataGridView.SelectedRows.Cast(Of DataGridViewRow)().Reverse()
             ' This moves the outer binding source to the selected grid row so that
             ' MessdatenBindingSource, which draws from it, follows that row. Count and the loop
             ' below depend on this position.
             MessungenBindingSource.Position = item.Index
 
-            ' The first selected series starts at row SelectedRows.Count - 1, and each further
-            ' series starts one row lower, so the last series processed starts at row 0.
+            ' The first series taken starts at row 0, and each further series starts on the
+            ' first row after the rows used by the previous series.
             maxRows -= 1
             If (maxRows < 0) Then
                 Exit Sub
@@ -240,10 +242,12 @@ Partial Public Class MainFrm
 
             'Platz für die Mittelwerte anlegen
             If (MessdatenBindingSource.Count > 1) Then
-                ' This undoes the increments of the loop above, so maxRows is back at the series'
-                ' start row. Example: start row 0 and 5 measurements fill rows 0 to 4, maxRows
-                ' reaches 5 and returns to 0.
-                maxRows -= MessdatenBindingSource.Count
+                ' maxRows already points to the row after the series' last row. One more step
+                ' offsets the decrement at the start of the next series. Example: start row 0 and
+                ' 5 measurements fill rows 0 to 4, maxRows reaches 5 and becomes 6.
+                maxRows += 1
+            Else
+                maxRows += 2
             End If
 
         Next

@@ -104,6 +104,20 @@ Public Class ReportTests
         Assert.Contains("txtBemerkungen = Abgasweg frei", report)
         Assert.True(HasRow(report, "40", "48"))
         Assert.True(HasRow(report, "50", "60"))
+
+        ' As Excel, each measurement's rows stand in the table, the continuous one's three too.
+        frm = StartWithData()
+        frm.MainTabControl.SelectedIndex = 2
+        For r = 2 To 0 Step -1
+            frm.MessungenDataGridView.Rows(r).Selected = True
+        Next
+        file = NewFile("messungen.xls")
+        WithAnswers(Sub() frm.ButtonPdfExportPunktMessungen.PerformClick(), Remark("alle"), AnswerFile(file))
+        CloseMainWindow()
+        report = IO.File.ReadAllText(file)
+        For Each co In {40, 48, 56, 64, 72}
+            Assert.True(HasRow(report, co.ToString, (co * 1.25).ToString))
+        Next
     End Sub
 
     <Fact>
