@@ -289,7 +289,7 @@ Partial Public Class MainFrm
 
             Messungen.Rows(3)(Messungcount) = row.Cells("O2DataGridViewTextBoxColumn").Value.ToString()
 
-            If Not row.Cells("Einheit1_Index").Value.ToString() = "" AndAlso row.Cells("Einheit1_Index").Value = 4 Or row.Cells("Einheit1_Index").Value = 5 Then
+            If Not row.Cells("Einheit1_Index").Value.ToString() = "" AndAlso (row.Cells("Einheit1_Index").Value = 4 OrElse row.Cells("Einheit1_Index").Value = 5) Then
                 Messungen.Rows(4)(Messungcount) = row.Cells("DataGridViewTextBoxColumn51").Value.ToString()
             Else
                 Messungen.Rows(4)(Messungcount) = ""
