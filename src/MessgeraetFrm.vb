@@ -16,22 +16,26 @@ Public Class MessgeraetFrm
         Dim SerialDictionary As New Dictionary(Of String, String)
         Dim SerialPorts() As String = SerialPort.GetPortNames()
 
-        Dim Serial As Management.ManagementObjectSearcher =
+        Using Serial As Management.ManagementObjectSearcher =
          New Management.ManagementObjectSearcher("Select * from Win32_PnPEntity Where ClassGuid='{4D36E978-E325-11CE-BFC1-08002BE10318}'")
 
-        Dim SerialDevices As Management.ManagementObjectCollection = Serial.Get()
+            Using SerialDevices As Management.ManagementObjectCollection = Serial.Get()
 
-        For Each Device As ManagementObject In SerialDevices
-            Dim DeviceName As String = CStr(Device("Name"))
-            For Each Port As String In SerialPorts
-                ' Only devices whose name ends in "(COMx)" for a port that is present now are
-                ' kept. For example, "USB Serial Port (COM3)" is stored under "COM3". A second
-                ' match for the same port makes Add throw.
-                If DeviceName.EndsWith(String.Format("({0})", Port)) Then
-                    SerialDictionary.Add(Port, DeviceName)
-                End If
-            Next
-        Next
+                For Each Device As ManagementObject In SerialDevices
+                    Using Device
+                        Dim DeviceName As String = CStr(Device("Name"))
+                        For Each Port As String In SerialPorts
+                            ' Only devices whose name ends in "(COMx)" for a port that is present now are
+                            ' kept. For example, "USB Serial Port (COM3)" is stored under "COM3". A second
+                            ' match for the same port makes Add throw.
+                            If DeviceName.EndsWith(String.Format("({0})", Port)) Then
+                                SerialDictionary.Add(Port, DeviceName)
+                            End If
+                        Next
+                    End Using
+                Next
+            End Using
+        End Using
 
         Return SerialDictionary
     End Function

@@ -12,6 +12,7 @@ Imports System.Text.RegularExpressions
 Namespace System.Management
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
         ' The device class of serial and parallel ports.
         Private Const PortsClassGuid As String = "{4D36E978-E325-11CE-BFC1-08002BE10318}"
 
@@ -53,10 +54,14 @@ Namespace System.Management
             If port.Contains("ttyACM") Then Return "USB Serial Device"
             Return "Communications Port"
         End Function
+
+        ''' <summary>Nothing is held, so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable(Of ManagementObject)
+        Implements IEnumerable(Of ManagementObject), IDisposable
 
         Private ReadOnly _items As List(Of ManagementObject)
 
@@ -71,9 +76,14 @@ Namespace System.Management
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _items.GetEnumerator()
         End Function
+
+        ''' <summary>Nothing is held, so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObject
+        Implements IDisposable
         Friend ReadOnly Properties As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
         Friend Sub New()
@@ -86,6 +96,10 @@ Namespace System.Management
                 Return Properties(propertyName)
             End Get
         End Property
+
+        ''' <summary>Nothing is held, so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
 End Namespace
