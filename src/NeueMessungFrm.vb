@@ -51,8 +51,12 @@ Public Class NeueMessungFrm
             If IndexCSVFeld < CSVFelder.Length Then
                 ' The analyser writes "." as decimal point, and it is swapped for the current
                 ' culture's separator, e.g. "20.9" becomes "20,9" under a comma culture. The swap
-                ' applies to every field, text fields included.
-                Aktueller_Wert = Replace(CSVFelder(IndexCSVFeld), ".", DecimalSeparator)
+                ' applies only to fields that read as numbers.
+                Aktueller_Wert = CSVFelder(IndexCSVFeld)
+                Dim Zahl As Double
+                If Double.TryParse(Aktueller_Wert, NumberStyles.Float, CultureInfo.InvariantCulture, Zahl) Then
+                    Aktueller_Wert = Replace(Aktueller_Wert, ".", DecimalSeparator)
+                End If
                 Aktueller_Wert = Trim(Aktueller_Wert)
             End If
             ' Missing or blank fields leave the column untouched, so the value from the device or
@@ -317,12 +321,17 @@ Public Class NeueMessungFrm
     End Sub
     Private Sub NeueMessungFrm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         Dim result As DialogResult
-        ' If the user confirms, the form closes without EndeMessung, so EndeMessung is not stamped
-        ' and Messungstyp is not saved.
+        ' If the user confirms, the measurement is ended and Messungstyp is saved before the form
+        ' closes.
         If CloseDurchMessungBeendenButton = False And MessungLäuft = True Then
             result = MessageBox.Show(My.Resources.WindowCloseMeasurementStopQuestion, My.Resources.StopMeasurement, MessageBoxButtons.YesNo, MessageBoxIcon.Information)
             If result <> DialogResult.Yes Then
                 e.Cancel = True
+            Else
+                DemodatenTimer.Enabled = False
+                MessungLäuft = False
+                If NeueMessung = False Then EndeMessung()
+                Messungstyp = TypComboBox.SelectedIndex
             End If
         Else
             ' This stamps the end of a measurement that is still open. EndeMessung resets
@@ -355,7 +364,7 @@ Public Class NeueMessungFrm
             .AddExtension = True
             .AutoUpgradeEnabled = False
             .Title = My.Resources.OpenMeasurementFile
-            .InitialDirectory = ImportMessungPath.Replace("My.Resources.J2KDL00CSV", "")
+            .InitialDirectory = ImportMessungPath.Replace(My.Resources.J2KDL00CSV, "")
             .RestoreDirectory = False
         End With
 
@@ -656,6 +665,7 @@ Public Class NeueMessungFrm
             Dim MessungStartDateAndTime As DateTime
             Dim MessungEndeDateAndTime As DateTime
 
+            CSVCloseDemoFile()
             Try
                 sr = My.Computer.FileSystem.OpenTextFileReader(aFilename, System.Text.Encoding.Default)
                 'die ersten beiden Zeilen enthalten Metainformationen zur Messung
@@ -666,6 +676,7 @@ Public Class NeueMessungFrm
 
                 If sr.Peek > -1 Then
                     ErsteZeile = sr.ReadLine
+                    LetzteZeile = ErsteZeile
                     Zeilenanzahl = Zeilenanzahl + 1
                 End If
 
@@ -762,7 +773,10 @@ Public Class NeueMessungFrm
 
                 CsvFelder = Zeichenkette.Split(",")
                 ' Import stops at the first row with fewer than 5 fields. Later rows are not read.
-                If CsvFelder.Length < 5 Then Exit While
+                If CsvFelder.Length < 5 Then
+                    MDBS.CancelEdit()
+                    Exit While
+                End If
 
                 If CsvFelder.Count > 0 Then DatumUhrzeit = CsvFelder(0)
                 If CsvFelder.Count > 1 Then Uhrzeit = CsvFelder(1)
@@ -785,6 +799,7 @@ Public Class NeueMessungFrm
             If Not sr Is Nothing Then
                 sr.Close()
             End If
+            sr = Nothing
             FortschrittFrm.Hide()
 
             ' The number shown is the first-pass line count, not the number of rows committed.
@@ -841,6 +856,7 @@ Public Class NeueMessungFrm
         If System.IO.File.Exists(sFilename) = False Then
         Else
             datensaetze = 0
+            CSVCloseDemoFile()
             sr = My.Computer.FileSystem.OpenTextFileReader(sFilename, System.Text.Encoding.Default)
 
             FileInfo = My.Computer.FileSystem.GetFileInfo(sFilename)
@@ -1008,12 +1024,12 @@ Public Class NeueMessungFrm
                     If CsvFelder.Count > 0 Then Zeichenkette = CsvFelder(0)
                     If CsvFelder.Count > 1 Then Uhrzeit = CsvFelder(1)
 
-                    ' A zeroed or empty date or time still creates the customer and site, but no
-                    ' measurement.
-                    If Not (Zeichenkette = "00.00.0000" OrElse Zeichenkette = "" OrElse Uhrzeit = "00:00:00" OrElse Uhrzeit = "") Then
+                    ' A zeroed, empty or unreadable date or time still creates the customer and
+                    ' site, but no measurement.
+                    Dim GelesenesDatum As DateTime
+                    If Not (Zeichenkette = "00.00.0000" OrElse Zeichenkette = "" OrElse Uhrzeit = "00:00:00" OrElse Uhrzeit = "") AndAlso DateTime.TryParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing, DateTimeStyles.None, GelesenesDatum) Then
 
-                        ' This parse has no Try, so a non-empty but malformed stamp throws out of
-                        ' this method with the reader and FortschrittFrm still open.
+                        ' The stamp was checked above, so this parse succeeds.
                         Dim MessungDatum As DateTime = DateTime.ParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing)
 
                         With MainFrm.MessungenBindingSource
@@ -1063,6 +1079,7 @@ Public Class NeueMessungFrm
             If Not sr Is Nothing Then
                 sr.Close()
             End If
+            sr = Nothing
 
             ' The message appears only when at least one measurement was recorded.
             If datensaetze > 0 Then MessageBox.Show(My.Resources.ThereWere & datensaetze.ToString & My.Resources.PointmeasurementReadAndAccounted, My.Resources.ImportSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Information)
