@@ -86,7 +86,9 @@ Public Class clsDigitalClock
     ''' </summary>
     Public Sub DrawRoundedRectangle(ByVal aSize As System.Drawing.Size)
         Dim myBrush As New SolidBrush(Color.Black)
-        g.FillRegion(myBrush, GetRoundedRect(New Rectangle(5, 5, aSize.Width - 10, aSize.Height - 10), 10))
+        Dim myRegion As System.Drawing.Region = GetRoundedRect(New Rectangle(5, 5, aSize.Width - 10, aSize.Height - 10), 10)
+        g.FillRegion(myBrush, myRegion)
+        myRegion.Dispose()
         myBrush.Dispose()
     End Sub
 
@@ -165,6 +167,8 @@ Public Class clsDigitalClock
             .AddArc(RoundedRect, 90, 90)
             .CloseFigure()
         End With
-        Return New System.Drawing.Region(RoundedPath)
+        Dim RoundedRegion As New System.Drawing.Region(RoundedPath)
+        RoundedPath.Dispose()
+        Return RoundedRegion
     End Function
 End Class
