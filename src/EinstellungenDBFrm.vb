@@ -403,7 +403,7 @@ Public Class EinstellungenDBFrm
         Dim Vals() As String
         Dim i As Integer
         Dim Col As DataGridViewColumn
-        Dim sw As System.IO.StreamReader = Nothing
+        Dim sr As System.IO.StreamReader = Nothing
 
         SepChar = GetCSVSeparator()
 
@@ -433,7 +433,7 @@ Public Class EinstellungenDBFrm
         End If
 
         Try
-            sw = New System.IO.StreamReader(ImportFile, System.Text.Encoding.Default)
+            sr = New System.IO.StreamReader(ImportFile, System.Text.Encoding.Default)
             ' DataGridView will not remove its uncommitted new row, so that last grid row is
             ' deselected first where the grid shows one (these grids don't). Only rows present in
             ' the grid are removed.
@@ -450,9 +450,9 @@ Public Class EinstellungenDBFrm
             End If
             ' An empty file makes ReadLine return Nothing, so Split throws and the Catch returns
             ' False. The first line is the header and is discarded.
-            Vals = sw.ReadLine.Split(SepChar)
-            While sw.Peek <> -1
-                Line = sw.ReadLine
+            Vals = sr.ReadLine.Split(SepChar)
+            While sr.Peek <> -1
+                Line = sr.ReadLine
                 Vals = Line.Split(SepChar)
                 DBS.AddNew()
                 ' Fields are matched by position to the visible grid columns, as the export writes
@@ -473,12 +473,12 @@ Public Class EinstellungenDBFrm
                 Next
                 DBS.EndEdit()
             End While
-            sw.Close()
+            sr.Close()
         Catch ex As Exception
             MsgBox("Error building datatable: " & ex.Message)
             Imp = False
         Finally
-            If sw IsNot Nothing Then sw.Close()
+            If sr IsNot Nothing Then sr.Close()
         End Try
         Return Imp
     End Function
