@@ -258,7 +258,7 @@ Partial Public Class MainFrm
         dok(wordDoc, bookmarks, bookmarkvalues)
     End Sub
 
-    Private Sub Chart1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MeasurementsChart.MouseClick
+    Private Sub MeasurementsChart_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MeasurementsChart.MouseClick
 
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
             Exit Sub
@@ -281,7 +281,7 @@ Partial Public Class MainFrm
 
     End Sub
 
-    Private Sub Chart1_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MeasurementsChart.MouseWheel
+    Private Sub MeasurementsChart_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MeasurementsChart.MouseWheel
         ' Step in X-axis units. With date X values stored as day counts, 0.001 is about 86
         ' seconds.
         Dim zoom As Double = 0.001
@@ -368,9 +368,9 @@ Partial Public Class MainFrm
     End Sub
 
     ''' <summary>
-    ''' Keeping focus on the chart keeps the mouse wheel events coming to Chart1_MouseWheel.
+    ''' Keeping focus on the chart keeps the mouse wheel events coming to MeasurementsChart_MouseWheel.
     ''' </summary>
-    Private Sub Chart1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MeasurementsChart.Leave
+    Private Sub MeasurementsChart_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MeasurementsChart.Leave
         MeasurementsChart.Focus()
     End Sub
 

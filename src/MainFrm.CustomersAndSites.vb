@@ -341,7 +341,7 @@ Partial Public Class MainFrm
 
         Dim Zelle As DataGridViewCell
         Dim Text As String
-        Dim Ergebniscell As String = Me.KundenSucheToolStripTextBox.Text.ToUpper
+        Dim Suchtext As String = Me.KundenSucheToolStripTextBox.Text.ToUpper
 
         Text = ""
 
@@ -352,7 +352,7 @@ Partial Public Class MainFrm
                 Zelle = KundenDataGridView.Rows.Item(Zeile).Cells(aZelle)
                 If Zelle.Value IsNot Nothing AndAlso Zelle.Value IsNot DBNull.Value Then
                     Text = CStr(Zelle.Value).ToUpper
-                    If Text.IndexOf(Ergebniscell) > -1 Then
+                    If Text.IndexOf(Suchtext) > -1 Then
                         ' The grid row index is used as the binding position, so grid rows must be
                         ' in binding source order.
                         KundenBindingSource.Position = Zeile
