@@ -796,10 +796,7 @@ Public Class NeueMessungFrm
             End While
 
 
-            If Not sr Is Nothing Then
-                sr.Close()
-            End If
-            sr = Nothing
+            CSVCloseDemoFile()
             FortschrittFrm.Hide()
 
             ' The number shown is the first-pass line count, not the number of rows committed.
@@ -1026,11 +1023,8 @@ Public Class NeueMessungFrm
 
                     ' A zeroed, empty or unreadable date or time still creates the customer and
                     ' site, but no measurement.
-                    Dim GelesenesDatum As DateTime
-                    If Not (Zeichenkette = "00.00.0000" OrElse Zeichenkette = "" OrElse Uhrzeit = "00:00:00" OrElse Uhrzeit = "") AndAlso DateTime.TryParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing, DateTimeStyles.None, GelesenesDatum) Then
-
-                        ' The stamp was checked above, so this parse succeeds.
-                        Dim MessungDatum As DateTime = DateTime.ParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing)
+                    Dim MessungDatum As DateTime
+                    If Not (Zeichenkette = "00.00.0000" OrElse Zeichenkette = "" OrElse Uhrzeit = "00:00:00" OrElse Uhrzeit = "") AndAlso DateTime.TryParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing, DateTimeStyles.None, MessungDatum) Then
 
                         With MainFrm.MessungenBindingSource
                             .AddNew()
@@ -1076,10 +1070,7 @@ Public Class NeueMessungFrm
             End While
             FortschrittFrm.Close()
 
-            If Not sr Is Nothing Then
-                sr.Close()
-            End If
-            sr = Nothing
+            CSVCloseDemoFile()
 
             ' The message appears only when at least one measurement was recorded.
             If datensaetze > 0 Then MessageBox.Show(My.Resources.ThereWere & datensaetze.ToString & My.Resources.PointmeasurementReadAndAccounted, My.Resources.ImportSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Information)
