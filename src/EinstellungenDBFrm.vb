@@ -473,7 +473,6 @@ Public Class EinstellungenDBFrm
                 Next
                 DBS.EndEdit()
             End While
-            sr.Close()
         Catch ex As Exception
             MsgBox("Error building datatable: " & ex.Message)
             Imp = False
@@ -528,7 +527,6 @@ Public Class EinstellungenDBFrm
             Using file As System.IO.StreamWriter = System.IO.File.CreateText(sDateiname)
                 file.Write(MainFrm.DAS5DatabaseDataSet.GetXml)
                 file.Flush()
-                file.Close()
             End Using
             SuccessBackup = True
         Catch ex As Exception
