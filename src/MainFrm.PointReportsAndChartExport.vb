@@ -154,8 +154,6 @@ Partial Public Class MainFrm
                     Messungen.Rows(34).Item(Messungsindex) = source("Seriennummer")
                     Exit For
                 Next
-            Else
-                Messungsindex -= 1  'bei nicht punktmessung nicht hochzählen
             End If
             Messungsindex -= 1  'Messungsvariable runtersetzen
         Next

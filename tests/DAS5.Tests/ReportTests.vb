@@ -87,8 +87,9 @@ Public Class ReportTests
         Dim frm = StartWithData()
         frm.MainTabControl.SelectedIndex = 2
         frm.MessungenDataGridView.ClearSelection()
-        frm.MessungenDataGridView.Rows(0).Selected = True
-        frm.MessungenDataGridView.Rows(1).Selected = True
+        For r = 0 To 2
+            frm.MessungenDataGridView.Rows(r).Selected = True
+        Next
         Dim file As String = NewFile("messungen.pdf")
         Dim opened = LogDesktopOpener()
 
@@ -102,7 +103,9 @@ Public Class ReportTests
         Assert.Contains("txtKundennummer = K-1001", report)
         Assert.Contains("txtMessortName = Heizraum Keller", report)
         Assert.Contains("txtBemerkungen = Abgasweg frei", report)
-        Assert.True(HasRow(report, "40", "48"))
+        ' Each column stands under its measurement's name; the continuous one's stays empty.
+        Assert.Contains("Messung3Name = M2" & vbLf, report)
+        Assert.Contains(vbLf & "40" & vbTab & "48" & vbTab & vbLf, report)
         Assert.True(HasRow(report, "50", "60"))
 
         ' As Excel, each measurement's rows stand in the table, the continuous one's three too.
