@@ -52,34 +52,32 @@ Partial Public Class MainFrm
     '*********************************************************************************
     Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeutschToolStripMenuItem.Click
 
-        My.Settings.Sprache = "de-DE"
-        ChangeLanguage(My.Settings.Sprache)
+        ChangeLanguage("de-DE")
 
     End Sub
 
     Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
 
-        My.Settings.Sprache = "en-US"
-        ChangeLanguage(My.Settings.Sprache)
+        ChangeLanguage("en-US")
 
     End Sub
 
     Private Sub FrancaisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrancaisToolStripMenuItem.Click
 
-        My.Settings.Sprache = "fr-FR"
-        ChangeLanguage(My.Settings.Sprache)
+        ChangeLanguage("fr-FR")
 
     End Sub
 
 
     Private Sub ChangeLanguage(ByVal lang As String)
 
-        ' Answering No leaves the form, data and connection untouched.
+        ' Answering No leaves the language setting, form, data and connection untouched.
         If System.Windows.Forms.MessageBox.Show(My.Resources.ReallyWantToChangeLanguage, _
                                                 My.Resources.Warning, _
                                                 System.Windows.Forms.MessageBoxButtons.YesNo, _
                                                 System.Windows.Forms.MessageBoxIcon.Exclamation _
                                                 ) = Windows.Forms.DialogResult.No Then Exit Sub
+        My.Settings.Sprache = lang
 
         ToolStripStatusLabel1.Text = My.Resources.DisconnectConnection
         ' IsOpen and the connect button are reset before the worker is started again, so the

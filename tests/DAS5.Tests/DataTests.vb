@@ -76,7 +76,7 @@ Public Class DataTests
         App.Settings.LastBackup = Date.Now.AddDays(-8).ToString("ddMMyyyyHHmmss")
         frm = StartMainWindow()
         Assert.Equal("R1", frm.DAS5DatabaseDataSet.Kunden.Single().Kundennummer)
-        Assert.Equal({1, "10.1.2.3", "en-US"}, {frm.KundenTabControl.SelectedIndex, frm.txtIpAddress.Text, App.Settings.Sprache})
+        Assert.Equal({1, "10.1.2.3", "de-DE"}, {frm.KundenTabControl.SelectedIndex, frm.txtIpAddress.Text, App.Settings.Sprache})
         Dim company As String = Nothing
         InDialog(Of EigeneDatenFrm)(frm.EigeneDatenToolStripMenuItem, Sub(d)
                                                                            company = d.CompanyTextBox.Text
