@@ -959,6 +959,15 @@ Public Class NeueMessungFrm
                         End Try
                     Else
                         Try
+                            If CsvFelder.Count > 0 Then Zeichenkette = CsvFelder(0)
+                            If CsvFelder.Count > 1 Then Uhrzeit = CsvFelder(1)
+                            ' An empty or zeroed date or time is replaced by the current one.
+                            If Zeichenkette = "00.00.0000" Or Zeichenkette = "" Then
+                                Zeichenkette = DateTime.Now.ToString("dd.MM.yyyy")
+                            End If
+                            If Uhrzeit = "00:00:00" Or Uhrzeit = "" Then
+                                Uhrzeit = DateTime.Now.ToString("HH:mm:ss")
+                            End If
                             Dim MessungDatum As DateTime = DateTime.ParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing)
 
                             With MainFrm.MessungenBindingSource
@@ -982,17 +991,6 @@ Public Class NeueMessungFrm
                                 .Current("KUNDENID") = MainFrm.KundenBindingSource.Current("KUNDENID")
                                 .Current("MESSORTID") = MainFrm.MessungenBindingSource.Current("MESSORTID")
 
-                                If CsvFelder.Count > 0 Then Zeichenkette = CsvFelder(0)
-                                If CsvFelder.Count > 1 Then Uhrzeit = CsvFelder(1)
-                                ' The substitutes only fit the format when the current culture
-                                ' writes short dates as dd.MM.yyyy and long times as HH:mm:ss.
-                                ' Otherwise the parse throws and the catch skips the row.
-                                If Zeichenkette = "00.00.0000" Or Zeichenkette = "" Then
-                                    Zeichenkette = DateTime.Now.ToShortDateString
-                                End If
-                                If Uhrzeit = "00:00:00" Or Uhrzeit = "" Then
-                                    Uhrzeit = DateTime.Now.ToLongTimeString
-                                End If
                                 MessungDatum = DateTime.ParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing)
 
                                 .Current("DatumUhrzeit") = MessungDatum

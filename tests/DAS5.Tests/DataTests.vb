@@ -237,9 +237,11 @@ Public Class DataTests
         ' Two measurements for a customer that doesn't exist yet.
         slots.Add(slots(0).Replace(",K1A,K1,", ",K3A,K3,"))
         slots.Add(slots(4))
+        ' And one without a date for a known customer: it is stamped today.
+        slots.Add(slots(0))
         For i As Integer = 0 To slots.Count - 1
             Dim fields() As String = slots(i).Split(","c)
-            fields(0) = "12.03.2024"
+            fields(0) = If(i = 6, "", "12.03.2024")
             fields(1) = "10:0" & i & ":00"
             fields(2) = i & ".5"
             fields(28) = "0"
@@ -250,8 +252,9 @@ Public Class DataTests
 
         Dim ds As DAS5DatabaseDataSet = frm.DAS5DatabaseDataSet
         Dim sites = ds.Messdaten.Select(Function(m) m.MessungenRow.MessorteRow.KundenRow.Kundennummer & "/" & m.MessungenRow.MessorteRow.Anlagennummer)
-        Assert.Equal({"K1/K1A", "K1/K1B", "K2/K2A", "K2/K2B", "K3/K3A", "K3/K3A"}, sites.ToArray())
-        Assert.Equal({0.5F, 1.5F, 2.5F, 3.5F, 4.5F, 5.5F}, ds.Messdaten.Select(Function(m) m.O2).ToArray())
+        Assert.Equal({"K1/K1A", "K1/K1B", "K2/K2A", "K2/K2B", "K3/K3A", "K3/K3A", "K1/K1A"}, sites.ToArray())
+        Assert.Equal({0.5F, 1.5F, 2.5F, 3.5F, 4.5F, 5.5F, 6.5F}, ds.Messdaten.Select(Function(m) m.O2).ToArray())
+        Assert.Equal(Date.Today.AddHours(10).AddMinutes(6), ds.Messungen.Last().StartMessung)
         Assert.All(ds.Messungen, Sub(m) Assert.Equal("Messung1", m.Bemerkung))
         AssertNoBlankRows(frm)
         CloseMainWindow()
