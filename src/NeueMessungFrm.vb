@@ -959,8 +959,6 @@ Public Class NeueMessungFrm
                         End Try
                     Else
                         Try
-                            If CsvFelder.Count > 0 Then Zeichenkette = CsvFelder(0)
-                            If CsvFelder.Count > 1 Then Uhrzeit = CsvFelder(1)
                             ' An empty or zeroed date or time is replaced by the current one.
                             If Zeichenkette = "00.00.0000" Or Zeichenkette = "" Then
                                 Zeichenkette = DateTime.Now.ToString("dd.MM.yyyy")
@@ -990,8 +988,6 @@ Public Class NeueMessungFrm
 
                                 .Current("KUNDENID") = MainFrm.KundenBindingSource.Current("KUNDENID")
                                 .Current("MESSORTID") = MainFrm.MessungenBindingSource.Current("MESSORTID")
-
-                                MessungDatum = DateTime.ParseExact((Zeichenkette & " " & Uhrzeit), "dd.MM.yyyy HH:mm:ss", Nothing)
 
                                 .Current("DatumUhrzeit") = MessungDatum
 
